@@ -2,75 +2,9 @@ Option Compare Text
 Option Strict Off
 Option Explicit On
 
-Module MjVariable
+Partial Module MjVariable
 
     Public PubPubIntC税処理 As Integer '税処理（内税計算か外税計算か）
-
-    Public PubStr見積日付() As String
-    Public PubStr注文日付() As String
-    Public PubStr新中区分() As String
-    Public PubStr車名() As String
-    Public PubStr車種() As String
-    Public PubStrグレード() As String
-    Public PubStr排気量() As String
-    Public PubStr排気量単位() As String
-    Public PubStr元号() As String
-    Public PubStrNenshiki_Keishiki() As String
-    Public PubStr希望納期() As String
-    Public PubStrSokoKyori() As String
-    Public PubStr塗色() As String
-    Public PubStr車検有効期限() As String
-
-    Public PubDecSharyoHontaiKin() As Decimal
-    Public PubDecYobi1Kin() As Decimal
-    Public PubDblSharyoHontaiTaxRitsu() As Double
-    Public PubDecSahryoHontaiKazeiTaishoKin() As Decimal
-    Public PubDecSharyoHontaiTaxKin() As Decimal
-
-    Public PubDblFuzokuhinTaxRitsu() As Double
-    Public PubDecFuzokuhinKin() As Decimal
-    Public PubDecFuzokuhinTaxKin() As Decimal
-
-    Public PubDblTokubetsuTaxRitsu() As Double
-    Public PubDecTokubetsuKin() As Decimal
-    Public PubDecTokubetsuTaxKin() As Decimal
-
-    Public PubStr予備2() As String
-    Public PubDecYobi2Money() As Decimal
-    Public PubDecYobi2TaxKin() As Decimal
-    Public PubDblYobi2TaxRitsu() As Double
-    Public PubDecGenkinHanbaiKakakuKin() As Decimal
-
-    Public PubDblShohiyouKazeiTaxRitsu() As Double
-    Public PubDecShohiyoKazeiTaxKin() As Decimal
-    Public PubDecShohiyoKazeiTotalKin() As Decimal
-    Public PubDecShohiyoHikazeiTotalKin() As Decimal
-    Public PubDecTaxAllTotalKin() As Decimal
-    Public PubDecSogokeiKin() As Decimal
-
-    Public PubDecW現金() As Decimal
-    Public PubDecW申込金() As Decimal
-    Public PubStr申込金日付() As String
-    Public PubDecW下取車価格() As Decimal
-    Public PubStr課税事業者区分() As String
-    Public PubDecShitadorishaTaxKin() As Decimal
-    Public PubDblShitadorishaTaxRitsu() As Double
-    Public PubDecW頭金合計() As Decimal
-    Public PubDecWご予算() As Decimal
-    Public PubDecW支払金合計() As Decimal
-    Public PubDecW割賦元金() As Decimal
-    Public PubStrW備考() As String
-    Public PubStrW氏名() As String
-    Public PubStrW郵便番号() As String
-    Public PubStrW住所1() As String
-    Public PubStrW住所2() As String
-    Public PubStrW電話番号() As String
-    Public PubStrWFAX番号() As String
-
-    Public PubDbl税率() As Double
-    Public PubInt端数処理() As Integer
-    Public PubInt税処理() As Integer
-
 
     '2012.07.11
     Public Sub S_SetForm_fMainFrmWork()

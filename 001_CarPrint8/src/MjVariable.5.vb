@@ -5,57 +5,17 @@ Imports CarPrint8.MidaVo
 Imports CarPrint8.MidaVoFunc
 Imports CarPrint8.MidaVoStringProc
 
-Module MjVariable
+Partial Module MjVariable
     '-------------------
     '--- 代行手数料関連 ---
-    Public PubDecKensaTorokuDaikoHiyo() As Decimal   '検査登録代行費用
-    Public PubDecShakoShomeiDaikoHiyo() As Decimal   '車庫証明代行費用
-    Public PubDecNoshaHiyo() As Decimal       '納車費用
-    Public PubDecShitadorishaDaikoHiyo() As Decimal  '下取車代行費用
-    Public PubDecShitadoriSateiryo() As Decimal      '下取車査定料
-    Public PubDecShokeihiKazeiYobiKin1() As Decimal       '消費税課税項目（予備１）
-    Public PubDecShokeihiKazeiYobiKin2() As Decimal       '消費税課税項目（予備２）
-    Public PubDecShokeihiKazeiYobiKin3() As Decimal       '消費税課税項目（予備３）
-    Public PubDecShokeihiKazeiYobiKin4() As Decimal       '消費税課税項目（予備４）
 
     '-------------------
     '--- 消費税関連 ---
-    Public PubDblShohiyouKazeiTaxRitsu() As Double  '消費税率
-    Public PubDecShohiyoKazeiTaxKin() As Decimal          '消費税額
-    Public PubDecShohiyoKazeiTotalKin() As Decimal        '消費税対象小計金額
-
-    Public PubDec検査登録() As Decimal         '検査登録
-    Public PubDec車庫証明() As Decimal         '車庫証明
-    Public PubDec下取車預法定費用() As Decimal     '下取車預法定費用
-    Public PubDec非課税他1() As Decimal        '非課税他 1
-    Public PubDec非課税他2() As Decimal        '非課税他 2
-    Public PubDec非課税他3() As Decimal        '非課税他 3
-    Public PubDec非課税他4() As Decimal        '非課税他 4
-    Public PubDecShohiyoHikazeiTotalKin() As Decimal      '非課税小計金額
 
     '-------------------
     '--- 税金関連 ---
-    Public PubDec自動車税額() As Decimal            ' Ｗ自動車税額
-    Public PubDec自動車取得税() As Decimal           ' Ｗ自動車取得税
-    Public PubDec自動車重量税() As Decimal           ' Ｗ自動車重量税
     '20050205修正↑
-    Public PubDec下取車未納自動車税() As Decimal         ' Ｗ下取車未納自動車税
-    Public PubDec自賠責保険料() As Decimal          ' Ｗ自賠責保険料
-    Public PubDecJAF() As Decimal              ' ＪＡＦ非課税
-    Public PubDecW任意保険金合計() As Decimal        ' Ｗ任意保険金合計
 
-    Public PubDecShohiyoAllTotalKin() As Decimal    '消費税込小計金額
-    Public PubDecW下取車査定額() As Decimal         ' Ｗ下取車査定額
-    Public PubStr課税事業者区分() As String        '課税区分
-    Public PubDecShitadorishaTaxKin() As Decimal      '下取車の消費税額
-    Public PubDblShitadorishaTaxRitsu() As Double   '下取車の消費税率
-
-    Public PubDecW頭金合計() As Decimal
-    Public PubDecW支払金合計() As Decimal
-    Public PubDecW割賦元金() As Decimal
-    Public PubStr下取車名() As String         ' 下取車名
-    Public PubInt端数処理() As Integer
-    Public PubInt税処理() As Integer
     ''' <summary>
     ''' Recomputes the taxable fee subtotal, its consumption tax and the non-taxable subtotal for
     ''' slot IntTbl. Every array read here must already be dimensioned to cover IntTbl.

@@ -1374,7 +1374,7 @@ Public Class f_SetCarKind
         Dim ObjIntForColmn, ObjIntForRowCnt As Integer
         Dim FileBuffer As String
         Dim ForInc As Integer
-        Dim ForeIndx As Long
+        Dim ForeIndx As Integer
         Dim HozonCode As Integer
         Dim HozonFlg As Boolean
 

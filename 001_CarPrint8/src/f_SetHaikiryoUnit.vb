@@ -472,8 +472,6 @@ Err_DataGridView1:
 
         For i = 0 To DataGridViewEx1.RowCount - 1               '行数分ループ
             strlineW = Trim(DataGridViewEx1.Item(0, i).Value & Space(1))
-            ReDim bufWk(strlineW.Length - 1)
-            encWk = MidaVoStringProc.GetCode(bufWk)
             ' Rows with blank names are left out of the file, which completes the delete.
             If strlineW = "" Then
                 'なにもしない

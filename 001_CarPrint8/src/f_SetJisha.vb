@@ -264,7 +264,7 @@ LoadError:
 ' Error text and number are shown. The form still closes, and the file may be partly written.
 SetError:
         Dim MsgRtn As Short
-        MsgRtn = S_MsgBox("設定値の書き込みに失敗しました。" & vbCrLf & _
+        Call S_MsgBox("設定値の書き込みに失敗しました。" & vbCrLf & _
                ErrorToString(Err.Number) & vbCrLf & _
                Err.Number, _
                "S", _

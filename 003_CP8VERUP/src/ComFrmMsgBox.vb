@@ -44,7 +44,7 @@ Public Class ComFrmMsgBox
             ' and 4 for Alt.
             Select Case ShortKeycode
                 Case 112 To 123
-                    SendKeys.Send("ESC")
+                    SendKeys.Send("{ESC}")
             End Select
         End If
         '-----------------------------------------------

@@ -1,0 +1,44 @@
+Imports System.Collections.Generic
+Imports System.Linq
+Imports System.Reflection
+
+''' <summary>
+''' Answers the modal dialogs that the program opens during a test, as a user would: it reads each
+''' message box and presses Yes (or OK), or No when Yes is False, and picks Folder in a folder dialog.
+''' </summary>
+Friend Class DialogDriver
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Public Yes As Boolean = True
+    Public Folder As String
+
+    Private WithEvents ObjTimer As New Timer With {.Interval = 50}
+
+    Public Sub New()
+        ObjTimer.Start()
+    End Sub
+
+    Private Sub ObjTimer_Tick(sender As Object, e As EventArgs) Handles ObjTimer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf f Is ComFrmMsgBox AndAlso f.Visible Then
+                Dim m = DirectCast(f, ComFrmMsgBox)
+                Messages.Add(m.TextBox1.Text)
+                If m.Button2.Visible AndAlso m.Button2.Text = "OK" Then
+                    m.Button2.PerformClick()
+                Else
+                    If Yes Then m.Button1.PerformClick() Else m.Button3.PerformClick()
+                End If
+            ElseIf f.Text = "Browse For Folder" AndAlso f.Visible Then
+                Dim tree = f.Controls.OfType(Of TreeView).First()
+                Dim fbd = DirectCast(tree.GetType().GetField("parentDialog", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(tree), FolderBrowserDialog)
+                fbd.SelectedPath = Folder
+                f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ObjTimer.Dispose()
+    End Sub
+End Class
