@@ -10,8 +10,8 @@ Partial Module MjVariable
 		' IndexOutOfRangeException. Not every field starts empty: the quotation date is today,
 		' formatted with P_DateFormat(4, ...); the new/used flag comes from
 		' P_GetPrintMarginInfo(10); doors start at 4 and displacement at "0.00". Every tax rate
-		' starts at PubCDbl税率 and the tax handling mode at PubPubIntC税処理. The rounding mode is
-		' taken from record 1, so resetting record 1 itself leaves its rounding mode unchanged. A
+		' starts at PubCDbl税率, the tax handling mode at PubPubIntC税処理 and the rounding mode at
+		' PubIntPubIntC端数処理. A
 		' field added to the record needs a default here and a copy line in S_WorkCopy, or that
 		' field carries stale data from a previous use.
 		Dim IntFor1 As Integer					'ループカウンタ
@@ -463,7 +463,7 @@ Partial Module MjVariable
 		'消費税処理
 		PubInt税処理(InIntTargetIndex) = PubPubIntC税処理
 		'端数処理
-		PubInt端数処理(InIntTargetIndex) = PubInt端数処理(1)
+		PubInt端数処理(InIntTargetIndex) = PubIntPubIntC端数処理
 		' The creation and update stamps are single values, not indexed by record. Resetting any
 		' one record clears them for all records.
 		PubStrW作成日付 = ""

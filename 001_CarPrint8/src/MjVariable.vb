@@ -35,6 +35,20 @@ Partial Module MjVariable
     ''' </summary>
     Public PubStrUsingPrinter, PubStrDefaultPrinter As String
     Public PubStrOrientation As String
+
+    '帳票の社名フォント・住所の印字形式（Module1.P_GetShameiFont が CarPrn08.ini から設定）
+    Public PubstrFontName1, PubstrFontName2 As String
+    Public PubDblFontSize1, PubDblFontSize2 As Double
+    Public PubBlnFontBold1, PubBlnFontBold2 As Boolean
+    Public PubBlnFontItalic1, PubBlnFontItalic2 As Boolean
+    Public PubIntAdressImage As Integer
+    Public PubIntPostNoSpace As Integer
+
+    '帳票ID（プリンタ：MidaVoTranslator.P_TransGetDefaultFile、余白：P_GetPrintMarginInfo のキー）
+    Public Enum REPORT_ID
+        Rpt_Est = 2
+        Rpt_EstAO = 3
+    End Enum
     Public PubStrSagakuOver As String
     Public PubStrSagakuMinus As String
 

@@ -12,6 +12,30 @@ Partial Friend Class fShokeihi
     Public WithEvents lblShohiyoKazeiTotalKin As System.Windows.Forms.Label
 
 	''' <summary>
+	''' 画面の金額欄から諸費用の課税対象額小計・消費税額・非課税額小計を計算して表示する。
+	''' 計算は S_ReCalc_ShokeihiWork と同じ（数値でない欄は０とみなす）。
+	''' </summary>
+	Private Sub S_Recalc()
+		Dim DblKazei As Double = 0
+		Dim DblHikazei As Double = 0
+
+		For Each ObjText As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {txtKensaDaikoHiyo, txtShakoShomeiDaikoHiyo, txtNoshaHiyo, txtShitadoriCarTetudukiHiyo, txtShitadoriCarSateiRyo, txtKazeiYobiKn1, txtKazeiYobiKn2, txtKazeiYobiKn3, txtKazeiYobiKn4}
+			DblKazei = DblKazei + P_TextKin(ObjText)
+		Next
+		For Each ObjText As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {txtKensaTorokuHiyou, txtShakoShomeiRyo, txtShitadoriCarAzukariHoteiHiyo, txtJidoshaZeigaku, txtJidoshaShutokuZeiGaku, txtJidoshaJuryoZeiGaku, txtShitadoriCarMinouJidoushaZeiGaku, txtJAF_Kanyuryo, txtJidoshaJibaisekiHokenKin, txtNiniHokenKin, txtHikazeiYobiKin1, txtHikazeiYobiKin2, txtHikazeiYobiKin3, txtHikazeiYobiKin4}
+			DblHikazei = DblHikazei + P_TextKin(ObjText)
+		Next
+
+		Me.lblShohiyoKazeiTotalKin.Text = MidaVoStringProc.P_NumFormatVB(DblKazei, "#,##0")
+		Me.lblShohiyoKazeiTazKin.Text = MidaVoStringProc.P_NumFormatVB(MidaVoFunc.P_GetShohizeigaku(DblKazei, P_TextKin(txtShohiyoTaxRitsu), MjVariable.PubInt端数処理(1), MjVariable.PubInt税処理(1)), "#,##0")
+		Me.lblShohiyoHikazeiTotalKin.Text = MidaVoStringProc.P_NumFormatVB(DblHikazei, "#,##0")
+	End Sub
+
+	Private Function P_TextKin(ByVal InText As System.Windows.Forms.TextBox) As Double
+		Return If(IsNumeric(Trim(InText.Text & Space(1))), CDbl(InText.Text), 0)
+	End Function
+
+	''' <summary>
 	''' Copies the stored cost breakdown at index 1 of each MjVariable array into this form's
 	''' controls. It returns True only when every assignment runs; it never writes anything back.
 	''' </summary>

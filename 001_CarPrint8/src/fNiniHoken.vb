@@ -1,0 +1,3 @@
+Public Class fNiniHoken
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class f_SelJibai
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class f_SelectFile
+    Inherits System.Windows.Forms.Form
+End Class

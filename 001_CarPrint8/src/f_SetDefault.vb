@@ -1,0 +1,3 @@
+Public Class f_SetDefault
+    Inherits System.Windows.Forms.Form
+End Class

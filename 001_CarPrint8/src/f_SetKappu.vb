@@ -1,0 +1,3 @@
+Public Class f_SetKappu
+    Inherits System.Windows.Forms.Form
+End Class
