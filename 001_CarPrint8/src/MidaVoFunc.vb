@@ -582,6 +582,8 @@ ErrSub:
 	' ======================================================================================
 	Public Sub S_OtherExeStartOnly(ByVal InStrExeName As String, ByVal InStrArgString As String)
 
+		' 区切り文字をOSのものに揃える（Mono ではプログラムのフォルダが正しく決まるように）
+		InStrExeName = InStrExeName.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
 		If Dir(InStrExeName, FileAttribute.Normal) = "" Then
 			MidaVoMsgBox.S_MsgBox(InStrExeName + " 無し", "S", 1)
 			Exit Sub
