@@ -77,9 +77,7 @@ Module MjAPI
     '宣言部
     Declare Function lstrlenW Lib "kernel32" (ByVal lpString As Integer) As Integer
 
-    '  ＩＮＩファイルの読み書き
-    Declare Function GetPrivateProfileString Lib "KERNEL32.DLL" Alias "GetPrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-    Declare Function WritePrivateProfileString Lib "KERNEL32.DLL" Alias "WritePrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
+    '  ＩＮＩファイルの読み書き：GetPrivateProfileString / WritePrivateProfileString は stubs/Kernel32Ini
 
     ' ---------------------------------------------------------------------
     '　機能：クイックソートメソッド（名前順）
