@@ -253,7 +253,7 @@ Partial Public Class f_SelJidoshaZei
             Select Case IntI
                 Case 0, 1, 2, 19
                     '非表示列
-                    DataGridViewEx1.Columns(IntI).Width = 0
+                    DataGridViewEx1.Columns(IntI).Width = DataGridViewEx1.Columns(IntI).MinimumWidth
                     DataGridViewEx1.Columns(IntI).Visible = False
                 Case 3, 4, 5
                     Select Case IntI

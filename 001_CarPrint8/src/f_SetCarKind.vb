@@ -994,7 +994,7 @@ Public Class f_SetCarKind
             Col4 = New DataGridViewTextBoxColumn
             Col4.HeaderText = "MIX_SORT"
             Col4.Name = "TextColumn4"
-            Col4.Width = 0
+            Col4.Width = Col4.MinimumWidth
             Col4.MinimumWidth = Col4.Width
             Col4.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
             Col4.ReadOnly = True
@@ -1057,7 +1057,7 @@ Public Class f_SetCarKind
             Col8 = New DataGridViewTextBoxColumn()
             Col8.HeaderText = "MIX_SORT"
             Col8.Name = "TextColumn4"
-            Col8.Width = 0
+            Col8.Width = Col8.MinimumWidth
             Col8.MinimumWidth = Col8.Width
             Col8.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
             Col8.ReadOnly = True
