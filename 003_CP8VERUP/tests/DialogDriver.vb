@@ -4,7 +4,8 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Answers the modal dialogs that the program opens during a test, as a user would: it reads each
-''' message box and presses Yes (or OK), or No when Yes is False, and picks Folder in a folder dialog.
+''' message box and presses Yes (or OK), or No when Yes is False, picks Folder in a folder dialog,
+''' and runs the steps given with OnShown when a window of that kind opens.
 ''' </summary>
 Friend Class DialogDriver
     Implements IDisposable
@@ -14,6 +15,13 @@ Friend Class DialogDriver
     Public Folder As String
 
     Private WithEvents ObjTimer As New Timer With {.Interval = 50}
+    Private ReadOnly ObjSteps As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+
+    Private ObjFailure As Exception
+
+    Public Sub OnShown(Of T As Form)(ByVal InSteps As Action(Of T))
+        ObjSteps.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) InSteps(DirectCast(f, T))))
+    End Sub
 
     Public Sub New()
         ObjTimer.Start()
@@ -29,6 +37,21 @@ Friend Class DialogDriver
                 Else
                     If Yes Then m.Button1.PerformClick() Else m.Button3.PerformClick()
                 End If
+            ElseIf ObjSteps.Exists(Function(x) x.Key Is f.GetType()) AndAlso f.Visible Then
+                Dim ObjStep = ObjSteps.First(Function(x) x.Key Is f.GetType())
+                Dim ObjForm As Form = f
+                ObjSteps.Remove(ObjStep)
+                ' Run from the message loop, not in this tick, so that the timer keeps answering the
+                ' dialogs that the steps open. A failing step closes its window and fails the test.
+                f.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        Try
+                            ObjStep.Value.Invoke(ObjForm)
+                        Catch ex As Exception
+                            If ObjFailure Is Nothing Then ObjFailure = ex
+                            ObjForm.Dispose()
+                        End Try
+                    End Sub))
             ElseIf f.Text = "Browse For Folder" AndAlso f.Visible Then
                 Dim tree = f.Controls.OfType(Of TreeView).First()
                 Dim fbd = DirectCast(tree.GetType().GetField("parentDialog", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(tree), FolderBrowserDialog)
@@ -40,5 +63,6 @@ Friend Class DialogDriver
 
     Public Sub Dispose() Implements IDisposable.Dispose
         ObjTimer.Dispose()
+        If ObjFailure IsNot Nothing Then Throw New Exception("A step failed", ObjFailure)
     End Sub
 End Class

@@ -1,0 +1,101 @@
+Imports System.Reflection
+
+''' <summary>
+''' The screens that the main window opens, used as a user would: each opens from its button on
+''' the main window, takes entries and writes them back when closed.
+''' </summary>
+Public Class ScreenTests
+    Implements IDisposable
+
+    Private ReadOnly ObjDriver As New DialogDriver
+    Private ReadOnly ObjMain As faMain = CarPrint8.My.MyProject.Forms.faMain
+
+    Public Sub New()
+        ObjMain.Show()
+        Application.DoEvents()
+    End Sub
+
+    ' Runs a form's own handler, as its key or grid click does.
+    Friend Shared Sub S_Call(ByVal InForm As Object, ByVal InName As String, ByVal ParamArray InArgs() As Object)
+        InForm.GetType().GetMethod(InName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(InForm, InArgs)
+    End Sub
+
+    Friend Shared Function F_Row(ByVal InGrid As DataGridView, ByVal InText As String) As Integer
+        Return InGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) (c.Value & "") = InText)).Index
+    End Function
+
+    ' Leaves each box for the next, so that its Leave handler runs.
+    Friend Shared Sub S_Enter(ByVal InForm As ContainerControl, ByVal ParamArray InPairs() As Object)
+        For IntI As Integer = 0 To InPairs.Length - 1 Step 2
+            InForm.ActiveControl = DirectCast(InPairs(IntI), Control)
+            InForm.ActiveControl.Text = InPairs(IntI + 1)
+            InForm.ActiveControl = Nothing
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SaleCarTakesAPickedMakeAndModelAndItsPrice()
+        ObjDriver.OnShown(Of f_SetCarName)(Sub(f) S_Call(f, "S_Selected", F_Row(f.DataGridViewEx1, "ホンダ")))
+        ObjDriver.OnShown(Of f_SetCarKind)(Sub(f) S_Call(f, "S_Selected", F_Row(f.DataGridViewEx1, "フィット")))
+        ObjDriver.OnShown(Of fSalecar)(
+            Sub(f)
+                For Each ObjBox In New TextBox() {f.txtCarShamei, f.txtCarShashu}
+                    f.ActiveControl = ObjBox
+                    S_Call(f, "fSalecar_KeyDown", f, New KeyEventArgs(Keys.Control Or Keys.F5))
+                Next
+                S_Enter(f, f.txtSharyoHontaiKin, "1800000")
+                f.CmdExit.PerformClick()
+            End Sub)
+
+        ObjMain.CmdSalecar.PerformClick()
+
+        Assert.Equal("ホンダ", ObjMain.txtCarShamei.Text)
+        Assert.Equal("フィット", ObjMain.txtCarShashu.Text)
+        Assert.Equal("1,800,000", ObjMain.txtSharyoHontaiKakaku.Text)
+        Assert.Equal("180,000", ObjMain.lblSharyoHontaiTaxKin.Text)
+        Assert.Equal("1,980,000", ObjMain.lblSogokeiZeikomiKin.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FeesTakeAmountsAndAPickedWeightTaxIntoTheTotals()
+        ObjDriver.OnShown(Of f_SelJuryoZei)(Sub(f) S_Call(f, "S_Selected", 3, 2))
+        ObjDriver.OnShown(Of fShokeihi)(
+            Sub(f)
+                S_Enter(f, f.txtKensaDaikoHiyo, "15000", f.txtNoshaHiyo, "5001", f.txtKensaTorokuHiyou, "2000")
+                Assert.Equal("20,001", f.lblShohiyoKazeiTotalKin.Text)
+                Assert.Equal("2,000", f.lblShohiyoKazeiTazKin.Text)
+                f.CmdJuryoZeiList.PerformClick()
+                Assert.Equal("22,500", f.txtJidoshaJuryoZeiGaku.Text)
+                Assert.Equal("24,500", f.lblShohiyoHikazeiTotalKin.Text)
+                f.CmdExit.PerformClick()
+            End Sub)
+
+        ObjMain.CmdShokeihi.PerformClick()
+
+        Assert.Equal("20,001", ObjMain.lblShohiyouKazeiKinKei.Text)
+        Assert.Equal("2,000", ObjMain.lblShohiyouKazeiTaxKin.Text)
+        Assert.Equal("24,500", ObjMain.lblShohiyouHiKazeiKinKei.Text)
+        Assert.Equal("46,501", ObjMain.lblSogokeiZeikomiKin.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TradeInPriceGoesToThePaymentSide()
+        ObjDriver.OnShown(Of fTradein)(
+            Sub(f)
+                S_Enter(f, f.txtShidaroriCarShamei, "カローラ", f.txtShitadoriCarSateigaku, "300000")
+                f.CmdExit.PerformClick()
+            End Sub)
+
+        ObjMain.CmdTradein.PerformClick()
+
+        Assert.Equal("300,000", ObjMain.txtPayShitadoriCarKin.Text)
+        Assert.Equal("300,000", ObjMain.lblPayAtamaKin.Text)
+        Assert.True(ObjMain.CmdNebikiShitadori.Enabled)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ObjMain.Close()
+        ObjDriver.Dispose()
+    End Sub
+
+End Class
