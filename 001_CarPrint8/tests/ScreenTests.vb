@@ -79,6 +79,32 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub CarTaxTableGivesTheProratedAmountAndMonthOfTheSchedule()
+        ObjDriver.OnShown(Of f_SelJidoshaZei)(
+            Sub(f)
+                Assert.Equal("乗用車<自家用>", f.CmbSelCarType.Text)
+                f.CmbSelect.SelectedIndex = 0
+                f.CmbSelCarType.SelectedIndex = f.CmbSelCarType.Items.IndexOf("軽自動車[四輪以上](自家用乗用)")
+                Assert.Equal("7,200", f.DataGridViewEx1.Item(6, 0).Value)
+                f.CmbSelect.SelectedIndex = 1
+                f.CmbSelCarType.SelectedIndex = 0
+                ' 36,000 a year, registered in October: 5 months left, 15,000
+                S_Call(f, "S_Selected", 13, F_Row(f.DataGridViewEx1, "1.5リットル超2リットル以下(2019/10～)"))
+            End Sub)
+        ObjDriver.OnShown(Of fShokeihi)(
+            Sub(f)
+                f.CmdJdoshaZeiList.PerformClick()
+                Assert.Equal("15,000", f.txtJidoshaZeigaku.Text)
+                Assert.Equal("10", f.txtJidoshaZeiStaMM.Text)
+                f.CmdExit.PerformClick()
+            End Sub)
+
+        ObjMain.CmdShokeihi.PerformClick()
+
+        Assert.Equal("15,000", ObjMain.lblShohiyouHiKazeiKinKei.Text)
+    End Sub
+
+    <Fact>
     Public Sub TradeInPriceGoesToThePaymentSide()
         ObjDriver.OnShown(Of fTradein)(
             Sub(f)
