@@ -451,6 +451,7 @@ Friend Class f_PostNo
             '郵便番号辞書ファイルエラー
 Err_Renamed: 
             MsgBox(ErrorToString(Err.Number) & Chr(13) & Err.Number & Chr(13) & "EDBprint PostNo Form_Load_Err")
+            FileClose(1)
 
         End If
 

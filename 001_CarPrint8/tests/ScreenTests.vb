@@ -119,6 +119,37 @@ Public Class ScreenTests
         Assert.True(ObjMain.CmdNebikiShitadori.Enabled)
     End Sub
 
+    <Fact>
+    Public Sub PostcodeLookUpFillsTheAddressAndAsksBeforeReplacingIt()
+        ObjDriver.OnShown(Of f_PostNo)(
+            Sub(f)
+                Assert.Equal("1000001 | 東京都千代田区千代田", f.List1.Items(0))
+                f.List1.SelectedIndex = 0
+                S_Call(f, "List1_Click", f.List1, EventArgs.Empty)
+            End Sub)
+        ObjMain.txtCustomerPostNo.Text = "100-0001"
+        ObjMain.CmdPostNo.PerformClick()
+        Assert.Equal("100-0001", ObjMain.txtCustomerPostNo.Text)
+        Assert.Equal("東京都千代田区千代田", ObjMain.txtCustomerAdress1.Text)
+
+        ObjDriver.Yes = False
+        ObjDriver.OnShown(Of f_PostNo)(
+            Sub(f)
+                f.List1.SelectedIndex = f.List1.FindString("1020082")
+                S_Call(f, "List1_Click", f.List1, EventArgs.Empty)
+            End Sub)
+        ObjMain.txtCustomerPostNo.Text = "102"
+        ObjMain.CmdPostNo.PerformClick()
+        Assert.Equal("入力済の住所を選択した住所に置き換えて宜しいですか？", ObjDriver.Messages(ObjDriver.Messages.Count - 2))
+        Assert.Equal("住所の参照入力を中止しました。", ObjDriver.Messages.Last())
+        Assert.Equal("東京都千代田区千代田", ObjMain.txtCustomerAdress1.Text)
+
+        ObjDriver.OnShown(Of f_PostNo)(Sub(f) f.CmdExit.PerformClick())
+        ObjMain.txtCustomerPostNo.Text = "900-0001"
+        ObjMain.CmdPostNo.PerformClick()
+        Assert.StartsWith("郵便番号辞書ファイルが存在しません。", ObjDriver.Messages.Last())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         ObjMain.Close()
         ObjDriver.Dispose()

@@ -37,7 +37,7 @@ Friend Class DialogDriver
                 Else
                     If Yes Then m.Button1.PerformClick() Else m.Button3.PerformClick()
                 End If
-            ElseIf ObjSteps.Exists(Function(x) x.Key Is f.GetType()) AndAlso f.Visible Then
+            ElseIf ObjSteps.Exists(Function(x) x.Key Is f.GetType()) AndAlso Form.ActiveForm Is f Then
                 Dim ObjStep = ObjSteps.First(Function(x) x.Key Is f.GetType())
                 Dim ObjForm As Form = f
                 ObjSteps.Remove(ObjStep)
