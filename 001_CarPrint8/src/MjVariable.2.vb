@@ -851,10 +851,7 @@ Partial Module MjVariable
 		PubStrWFAX番号(InIntTargetIndex) = PubStrWFAX番号(InIntSourceIndex)
 		'売上日付
 		PubStrW売上日付(InIntTargetIndex) = PubStrW売上日付(InIntSourceIndex)
-		' This is the only field in the copy that is not taken from the source. The target always
-		' ends up with an empty PubStrW割賦元金入金日付, even when the source has one.
-		PubStrW割賦元金入金日付(InIntTargetIndex) = ""
-		' The cash receipt date is copied, unlike the date cleared just above it.
+		PubStrW割賦元金入金日付(InIntTargetIndex) = PubStrW割賦元金入金日付(InIntSourceIndex)
 		PubStr現金入金日付(InIntTargetIndex) = PubStr現金入金日付(InIntSourceIndex)
 		'入金完了日付
 		PubStrW入金完了日付(InIntTargetIndex) = PubStrW入金完了日付(InIntSourceIndex)

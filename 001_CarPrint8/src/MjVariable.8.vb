@@ -87,7 +87,7 @@ Partial Module MjVariable
         ' The file has no field names: each value's meaning is its line position after this fixed
         ' header line. Adding, removing or moving any WriteLine shifts every later field. A value
         ' that contains a line break shifts them the same way.
-        objStreamW.WriteLine("CarPrint SampleWorks2010/07/01")                       'ヘッダー
+        objStreamW.WriteLine(PubCnStr_HeaderRecordNew)                       'ヘッダー
         ' Each field is written as Trim(value & "" & Space(1)). Concatenation turns Nothing into
         ' "" and a number into text, and Trim strips the outer spaces. So an unset value becomes
         ' an empty line, and "  ABC " becomes "ABC".
