@@ -18,7 +18,7 @@ Partial Public Class Rpt_EstAE02
         Me.PageHeader = New DataDynamics.ActiveReports.PageHeader With {.Height = 0.5F}
         Me.Detail = New DataDynamics.ActiveReports.Detail With {.Height = 9.51F}
         Me.PageFooter = New DataDynamics.ActiveReports.PageFooter With {.Height = 0.2F}
-        Me.labelHyoukabanInfo = New DataDynamics.ActiveReports.Label With {.Name = "labelHyoukabanInfo", .Left = 2.00F, .Top = 0.00F, .Width = 4.00F, .Height = 0.40F}
+        Me.labelHyoukabanInfo = New DataDynamics.ActiveReports.Label With {.Name = "labelHyoukabanInfo", .Text = "評価版", .Font = New Font(FontFamily.GenericSansSerif, 20.0F, FontStyle.Bold), .Alignment = DataDynamics.ActiveReports.TextAlignment.Center, .Left = 2.00F, .Top = 0.00F, .Width = 4.00F, .Height = 0.40F}
         Me.lblUserNmTopInfo = New DataDynamics.ActiveReports.Label With {.Name = "lblUserNmTopInfo", .Left = 0.05F, .Top = 0.00F, .Width = 1.85F, .Height = 0.18F}
         Me.lblUserName1 = New DataDynamics.ActiveReports.Label With {.Name = "lblUserName1", .Left = 1.95F, .Top = 0.00F, .Width = 1.85F, .Height = 0.18F}
         Me.lblUserName2 = New DataDynamics.ActiveReports.Label With {.Name = "lblUserName2", .Left = 3.85F, .Top = 0.00F, .Width = 1.85F, .Height = 0.18F}
