@@ -987,7 +987,7 @@ Public Class f_SetCarKind
             Col3.ReadOnly = True
             Col3.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
             Col3.Name = "TextColumn3"
-            Col3.Width = 65
+            Col3.Width = Col3.MinimumWidth
             Col3.Visible = False
             DataGridViewEx1.Columns.Insert(ObjDataGridViewEx1.TBL_INDEX, Col3)
             ' 並び順のための組み合わせデータ格納項目
