@@ -17,10 +17,12 @@ Friend Class DialogDriver
     Private WithEvents ObjTimer As New Timer With {.Interval = 50}
     Private ReadOnly ObjSteps As New List(Of KeyValuePair(Of Type, Action(Of Form)))
 
-    Private ObjFailure As Exception
-
     Public Sub OnShown(Of T As Form)(ByVal InSteps As Action(Of T))
-        ObjSteps.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) InSteps(DirectCast(f, T))))
+        OnShown(GetType(T), Sub(f) InSteps(DirectCast(f, T)))
+    End Sub
+
+    Public Sub OnShown(ByVal InType As Type, ByVal InSteps As Action(Of Form))
+        ObjSteps.Add(New KeyValuePair(Of Type, Action(Of Form))(InType, InSteps))
     End Sub
 
     Public Sub New()
@@ -37,19 +39,21 @@ Friend Class DialogDriver
                 Else
                     If Yes Then m.Button1.PerformClick() Else m.Button3.PerformClick()
                 End If
-            ElseIf ObjSteps.Exists(Function(x) x.Key Is f.GetType()) AndAlso Form.ActiveForm Is f Then
+            ElseIf ObjSteps.Exists(Function(x) x.Key Is f.GetType()) AndAlso F_Ready(f) Then
                 Dim ObjStep = ObjSteps.First(Function(x) x.Key Is f.GetType())
                 Dim ObjForm As Form = f
                 ObjSteps.Remove(ObjStep)
                 ' Run from the message loop, not in this tick, so that the timer keeps answering the
-                ' dialogs that the steps open. A failing step closes its window and fails the test.
+                ' dialogs that the steps open.
                 f.BeginInvoke(New MethodInvoker(
                     Sub()
                         Try
                             ObjStep.Value.Invoke(ObjForm)
                         Catch ex As Exception
-                            If ObjFailure Is Nothing Then ObjFailure = ex
-                            ObjForm.Dispose()
+                            ' The window may refuse to close, so a failed step ends the test run
+                            ' rather than leave it waiting.
+                            Console.Error.WriteLine("A step failed on " & ObjForm.Text & ": " & ex.ToString())
+                            Environment.Exit(1)
                         End Try
                     End Sub))
             ElseIf f.Text = "Browse For Folder" AndAlso f.Visible Then
@@ -61,8 +65,17 @@ Friend Class DialogDriver
         Next
     End Sub
 
+    ' A window is ready for its steps once it is active (its Activated handler has run), or a
+    ' second after it opened when the window manager leaves it inactive.
+    Private ReadOnly ObjSeen As New Dictionary(Of Form, Date)
+
+    Private Function F_Ready(ByVal InForm As Form) As Boolean
+        If Not InForm.Visible Then Return False
+        If Not ObjSeen.ContainsKey(InForm) Then ObjSeen(InForm) = Date.Now
+        Return Form.ActiveForm Is InForm OrElse Date.Now - ObjSeen(InForm) > TimeSpan.FromSeconds(1)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         ObjTimer.Dispose()
-        If ObjFailure IsNot Nothing Then Throw New Exception("A step failed", ObjFailure)
     End Sub
 End Class
