@@ -78,6 +78,130 @@ Public Class SettingsTests
         Assert.Contains("テスト", StrNames)
     End Sub
 
+    <Fact>
+    Public Sub TheCompanyAddressIsPrintedOnTheEstimate()
+        S_Keep(PubCn_CarPrn06)
+        ObjDriver.OnShown(Of f_SetJisha)(
+            Sub(f)
+                f.txtAdress1.Text = "大阪府大阪市北区梅田１－１"
+                f.CmdExit.PerformClick()
+            End Sub)
+        Call P_MentenanceStart("mSetEtcMyName")
+
+        Call S_WorkSetFrmMainForm()
+        Dim ObjReport As New Rpt_EstAE02
+        ObjReport.Run()
+        Assert.Contains(ObjReport.Document.Pages(0).Items, Function(x) x.Text.Contains("大阪府大阪市北区梅田１－１"))
+    End Sub
+
+    <Fact>
+    Public Sub ATaxRateOverAHundredIsRefusedAndANewRateRecalculatesTheMainWindow()
+        S_Keep(PubCn_CarPrn07)
+        ScreenTests.S_Enter(ObjMain, ObjMain.txtSharyoHontaiKakaku, "1000000")
+        ObjDriver.OnShown(Of f_SetTax)(
+            Sub(f)
+                f.txtTaxRitsu.Text = "101"
+                f.CmdUpdate.PerformClick()
+                Assert.Equal("０～１００の数値を入力して下さい。", ObjDriver.Messages.Last())
+                ObjDriver.OnShown(Of f_SetTax)(
+                    Sub(g)
+                        g.txtTaxRitsu.Text = "8"
+                        g.CmdUpdate.PerformClick()
+                    End Sub)
+            End Sub)
+        Call P_MentenanceStart("mSetEtcTaxSet")
+
+        Assert.StartsWith("設定した消費税の設定値と画面上の消費税の設定値が異なります。", ObjDriver.Messages.Last())
+        Assert.Equal("80,000", ObjMain.lblSharyoHontaiTaxKin.Text)
+        Assert.Equal("8", File.ReadAllLines(PubStrCurrentPath & PubCn_CarPrn07)(0))
+    End Sub
+
+    <Fact>
+    Public Sub AFeeDefaultIsKeptAndFilledInByF5AndALongTaxNameIsRefused()
+        S_Keep(PubCn_CarPrn04)
+        ObjDriver.OnShown(Of f_SetShokeihi)(
+            Sub(f)
+                f.RbtnOption1.Checked = True
+                f.txt課税金額1.Text = "16000"
+                f.txtJidoshaShutokuZeiName.Text = "自動車取得税名称"
+                f.CmdExit.PerformClick()
+                Assert.StartsWith("自動車取得税名称設定は６文字以内", ObjDriver.Messages.Last())
+                ObjDriver.OnShown(Of f_SetShokeihi)(
+                    Sub(g)
+                        g.txtJidoshaShutokuZeiName.Text = "環境性能割"
+                        g.CmdExit.PerformClick()
+                    End Sub)
+            End Sub)
+        Call P_MentenanceStart("mSetEtcShokeihi")
+
+        ObjDriver.OnShown(Of fShokeihi)(
+            Sub(f)
+                f.CmdTeikeiSet_Futu.PerformClick()
+                Assert.Equal("16,000", f.txtKensaDaikoHiyo.Text)
+                Assert.Equal("環境性能割", f.lblShutokuzeiName.Text.Trim())
+                f.CmdExit.PerformClick()
+            End Sub)
+        ObjMain.CmdShokeihi.PerformClick()
+        Assert.Equal("16,000", ObjMain.lblShohiyouKazeiKinKei.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AnAccessoryIsSavedUnderItsCode()
+        S_Keep(PubCn_CarPrn03)
+        ObjDriver.OnShown(Of f_SetAccessorie)(
+            Sub(f)
+                f._付属品名_0.Text = "フロアマット"
+                f._付属品数_0.Text = "1"
+                f.txtFuzokuhinUnitPrice_0.Text = "25000"
+                f.CmdExit.PerformClick()
+            End Sub)
+        ObjDriver.OnShown(Of f_SetAccLine)(
+            Sub(f)
+                ScreenTests.S_Call(f, "P_Selected", 0)
+                f.CmdExit.PerformClick()
+            End Sub)
+        Call P_MentenanceStart("mSetEtcFuzoku")
+
+        Dim StrName As String = "", DblUnit As Double, DblPrice As Double
+        Assert.True(P翻訳Accessries(1, StrName, DblUnit, DblPrice))
+        Assert.Equal("フロアマット", StrName)
+        Assert.Equal(25000.0, DblPrice)
+    End Sub
+
+    <Fact>
+    Public Sub LoanRatesAreSavedInTheirLayoutAndABadRateIsRefused()
+        S_Keep(PubCn_CarPrn01)
+        ObjDriver.OnShown(Of f_SetKappu)(
+            Sub(f)
+                f.DataGridView1(1, 0).Value = "abc"
+                f.CmdExit.PerformClick()
+                Assert.StartsWith("No.01 の手数料率", ObjDriver.Messages.Last())
+                f.DataGridView1(1, 0).Value = "2.5"
+                f.CmdExit.PerformClick()
+            End Sub)
+        Call P_MentenanceStart("mSetEtcLoan")
+
+        Dim StrRound As String = "", StrRitsu As String = "", StrBonus As String = ""
+        Assert.True(P_KappuFileRead(StrRound, StrRitsu, StrBonus))
+        Assert.StartsWith("02.5000,02.7700,", StrRitsu)
+        Assert.Equal("01:02.5000,01", File.ReadAllLines(PubStrCurrentPath & PubCn_CarPrn01)(1))
+    End Sub
+
+    <Fact>
+    Public Sub TheInitialNewOrUsedValueIsSavedAndUsedForANewEstimate()
+        S_Keep(PubCn_CarPrn17)
+        ObjDriver.OnShown(Of f_SetDefault)(
+            Sub(f)
+                f.CmbShinChu.SelectedIndex = 2
+                f.CmdExit.PerformClick()
+            End Sub)
+        Call P_MentenanceStart("mSetEtcSetDefault")
+
+        Assert.Equal("2", P_TransGetDefaultFile(1))
+        Call S_WorkInit(1)
+        Assert.Equal("2", PubStr新中区分(1))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         ObjMain.Close()
         For Each ObjFile In ObjKept
