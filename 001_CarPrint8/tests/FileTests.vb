@@ -2,22 +2,14 @@
 ''' Estimates saved as .CPV files and opened again, through MjVariable's own file functions.
 ''' </summary>
 Public Class FileTests
-    Implements IDisposable
-
-    Private ReadOnly ObjDriver As New DialogDriver
-    Private ReadOnly ObjMain As faMain = CarPrint8.My.MyProject.Forms.faMain
+    Inherits MainWindowTest
     Private ReadOnly StrFile As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".CPV")
-
-    Public Sub New()
-        ObjMain.Show()
-        Application.DoEvents()
-    End Sub
 
     <Fact>
     Public Sub ASavedEstimateOpensWithItsFieldsAndTotals()
         ObjMain.txtCustomerName.Text = "山田太郎"
         ObjMain.txtCarShamei.Text = "ホンダ"
-        ScreenTests.S_Enter(ObjMain, ObjMain.txtSharyoHontaiKakaku, "2000000", ObjMain.txtPayGenkin, "500000")
+        S_Enter(ObjMain, ObjMain.txtSharyoHontaiKakaku, "2000000", ObjMain.txtPayGenkin, "500000")
         PubDec検査登録(1) = 1200
         PubStrW割賦元金入金日付(1) = "2026/01/05"
         Call S_WorkSetFrmMainForm()
@@ -58,10 +50,9 @@ Public Class FileTests
         Assert.Equal("データが欠落しています。", ObjDriver.Messages.Last())
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         File.Delete(StrFile)
-        ObjMain.Close()
-        ObjDriver.Dispose()
+        MyBase.Dispose()
     End Sub
 
 End Class

@@ -3,22 +3,14 @@
 ''' installs the compulsory-insurance table.
 ''' </summary>
 Public Class InsuranceTests
-    Implements IDisposable
-
-    Private ReadOnly ObjDriver As New DialogDriver
-    Private ReadOnly ObjMain As faMain = CarPrint8.My.MyProject.Forms.faMain
-
-    Public Sub New()
-        ObjMain.Show()
-        Application.DoEvents()
-    End Sub
+    Inherits MainWindowTest
 
     <Fact>
     Public Sub APickedCompulsoryPremiumFillsMonthsAndPremium()
         ObjDriver.OnShown(Of f_SelJibai)(
             Sub(f)
                 f.List1.SelectedIndex = f.List1.FindString("自家用乗用自動車  24ヶ月")
-                ScreenTests.S_Call(f, "List1_Click", f.List1, EventArgs.Empty)
+                S_Call(f, "List1_Click", f.List1, EventArgs.Empty)
             End Sub)
         ObjDriver.OnShown(Of fShokeihi)(
             Sub(f)
@@ -101,11 +93,6 @@ Public Class InsuranceTests
             File.WriteAllText(StrTable, StrKept)
             File.Delete(StrNew)
         End Try
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ObjMain.Close()
-        ObjDriver.Dispose()
     End Sub
 
 End Class

@@ -3,24 +3,7 @@
 ''' program's own instance (My.Forms.faMain), which every screen and module writes to.
 ''' </summary>
 Public Class MainWindowTests
-    Implements IDisposable
-
-    Private ReadOnly ObjDriver As New DialogDriver
-    Private ReadOnly ObjMain As faMain = CarPrint8.My.MyProject.Forms.faMain
-
-    Public Sub New()
-        ObjMain.Show()
-        Application.DoEvents()
-    End Sub
-
-    ' Types into each box and leaves it for the next, as the user does.
-    Private Sub S_Enter(ByVal ParamArray InPairs() As Object)
-        For IntI As Integer = 0 To InPairs.Length - 1 Step 2
-            ObjMain.ActiveControl = DirectCast(InPairs(IntI), TextBox)
-            ObjMain.ActiveControl.Text = InPairs(IntI + 1)
-            ObjMain.ActiveControl = ObjMain.txtBiko
-        Next
-    End Sub
+    Inherits MainWindowTest
 
     <Fact>
     Public Sub StartRunsAsTrialAndShowsTodaysBlankEstimate()
@@ -36,7 +19,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub AmountsRecalculateTotalsTaxAndShortfall()
-        S_Enter(ObjMain.txtSharyoHontaiKakaku, "2000000", ObjMain.txtYobi1Money, "100000", ObjMain.txtPayGenkin, "1000000", ObjMain.txtYobi2Money, "")
+        S_Enter(ObjMain, ObjMain.txtSharyoHontaiKakaku, "2000000", ObjMain.txtYobi1Money, "100000", ObjMain.txtPayGenkin, "1000000", ObjMain.txtYobi2Money, "")
 
         Assert.Equal("0", ObjMain.txtYobi2Money.Text)
         Assert.Equal("2,000,000", ObjMain.txtSharyoHontaiKakaku.Text)
@@ -55,37 +38,36 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub AnAmountThatIsNotMoneyIsRefusedWithItsMessage()
-        S_Enter(ObjMain.txtSharyoHontaiKakaku, "12a")
+        S_Enter(ObjMain, ObjMain.txtSharyoHontaiKakaku, "12a")
         Assert.Contains("金額値に誤りがあります。", ObjDriver.Messages)
         Assert.Equal("12a", ObjMain.txtSharyoHontaiKakaku.Text)
-        S_Enter(ObjMain.txtSharyoHontaiKakaku, "0")
+        S_Enter(ObjMain, ObjMain.txtSharyoHontaiKakaku, "0")
     End Sub
 
     <Fact>
     Public Sub DiscountButtonsTakeUpTheDifference()
-        S_Enter(ObjMain.txtSharyoHontaiKakaku, "2000000", ObjMain.txtPayGenkin, "1000000")
+        S_Enter(ObjMain, ObjMain.txtSharyoHontaiKakaku, "2000000", ObjMain.txtPayGenkin, "1000000")
         ObjMain.CmdNebikiShiharaigaku.PerformClick()
         Assert.Equal("一致", ObjMain.lblPayKafuzoku.Text)
         Assert.Equal("1,000,000", ObjMain.lblSogokeiZeikomiKin.Text)
 
-        S_Enter(ObjMain.txtYobi1Money, "0", ObjMain.txtGoyosanKin, "1650000")
+        S_Enter(ObjMain, ObjMain.txtYobi1Money, "0", ObjMain.txtGoyosanKin, "1650000")
         Assert.Equal("不足", ObjMain.lblKafusoku.Text)
         ObjMain.CmdNebikiYosan.PerformClick()
         Assert.Equal("一致", ObjMain.lblKafusoku.Text)
         Assert.Equal("1,650,000", ObjMain.lblSogokeiZeikomiKin.Text)
 
         PubStr下取車名(1) = "下取車"
-        S_Enter(ObjMain.txtGoyosanKin, "0")
+        S_Enter(ObjMain, ObjMain.txtGoyosanKin, "0")
         Assert.True(ObjMain.CmdNebikiShitadori.Enabled)
         ObjMain.CmdNebikiShitadori.PerformClick()
         Assert.Equal("一致", ObjMain.lblPayKafuzoku.Text)
         Assert.Equal("650,000", ObjMain.txtPayShitadoriCarKin.Text)
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         PubStr下取車名(1) = ""
-        ObjMain.Close()
-        ObjDriver.Dispose()
+        MyBase.Dispose()
     End Sub
 
 End Class

@@ -2,18 +2,13 @@
 ''' The estimate and the order form, run on slot 1 as the main window's print items do.
 ''' </summary>
 Public Class ReportTests
-    Implements IDisposable
-
-    Private ReadOnly ObjDriver As New DialogDriver
-    Private ReadOnly ObjMain As faMain = CarPrint8.My.MyProject.Forms.faMain
+    Inherits MainWindowTest
 
     Public Sub New()
-        ObjMain.Show()
-        Application.DoEvents()
         ObjMain.txtCustomerName.Text = "山田太郎"
         ObjMain.txtCarShamei.Text = "ホンダ"
         ObjMain.txtCarShashu.Text = "フィット"
-        ScreenTests.S_Enter(ObjMain, ObjMain.txtSharyoHontaiKakaku, "2000000", ObjMain.txtPayGenkin, "500000")
+        S_Enter(ObjMain, ObjMain.txtSharyoHontaiKakaku, "2000000", ObjMain.txtPayGenkin, "500000")
         Call S_WorkSetFrmMainForm()
     End Sub
 
@@ -43,11 +38,6 @@ Public Class ReportTests
         Assert.Contains("2,000,000", StrTexts)
         Assert.Contains(StrTexts, Function(x) x.Contains("東京都千代田区千代田１－１"))
         Assert.Contains("評価版", StrTexts)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ObjMain.Close()
-        ObjDriver.Dispose()
     End Sub
 
 End Class

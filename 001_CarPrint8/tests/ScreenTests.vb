@@ -1,37 +1,9 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The screens that the main window opens, used as a user would: each opens from its button on
 ''' the main window, takes entries and writes them back when closed.
 ''' </summary>
 Public Class ScreenTests
-    Implements IDisposable
-
-    Private ReadOnly ObjDriver As New DialogDriver
-    Private ReadOnly ObjMain As faMain = CarPrint8.My.MyProject.Forms.faMain
-
-    Public Sub New()
-        ObjMain.Show()
-        Application.DoEvents()
-    End Sub
-
-    ' Runs a form's own handler, as its key or grid click does.
-    Friend Shared Sub S_Call(ByVal InForm As Object, ByVal InName As String, ByVal ParamArray InArgs() As Object)
-        InForm.GetType().GetMethod(InName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(InForm, InArgs)
-    End Sub
-
-    Friend Shared Function F_Row(ByVal InGrid As DataGridView, ByVal InText As String) As Integer
-        Return InGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) (c.Value & "") = InText)).Index
-    End Function
-
-    ' Leaves each box for the next, so that its Leave handler runs.
-    Friend Shared Sub S_Enter(ByVal InForm As ContainerControl, ByVal ParamArray InPairs() As Object)
-        For IntI As Integer = 0 To InPairs.Length - 1 Step 2
-            InForm.ActiveControl = DirectCast(InPairs(IntI), Control)
-            InForm.ActiveControl.Text = InPairs(IntI + 1)
-            InForm.ActiveControl = Nothing
-        Next
-    End Sub
+    Inherits MainWindowTest
 
     <Fact>
     Public Sub SaleCarTakesAPickedMakeAndModelAndItsPrice()
@@ -148,11 +120,6 @@ Public Class ScreenTests
         ObjMain.txtCustomerPostNo.Text = "900-0001"
         ObjMain.CmdPostNo.PerformClick()
         Assert.StartsWith("郵便番号辞書ファイルが存在しません。", ObjDriver.Messages.Last())
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ObjMain.Close()
-        ObjDriver.Dispose()
     End Sub
 
 End Class

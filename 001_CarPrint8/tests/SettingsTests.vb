@@ -7,16 +7,8 @@ Imports System.Reflection
 ''' each test.
 ''' </summary>
 Public Class SettingsTests
-    Implements IDisposable
-
-    Private ReadOnly ObjDriver As New DialogDriver
-    Private ReadOnly ObjMain As faMain = CarPrint8.My.MyProject.Forms.faMain
+    Inherits MainWindowTest
     Private ReadOnly ObjKept As New Dictionary(Of String, Byte())
-
-    Public Sub New()
-        ObjMain.Show()
-        Application.DoEvents()
-    End Sub
 
     Private Sub S_Keep(ByVal ParamArray InFiles() As String)
         For Each StrFile As String In InFiles
@@ -97,7 +89,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub ATaxRateOverAHundredIsRefusedAndANewRateRecalculatesTheMainWindow()
         S_Keep(PubCn_CarPrn07)
-        ScreenTests.S_Enter(ObjMain, ObjMain.txtSharyoHontaiKakaku, "1000000")
+        S_Enter(ObjMain, ObjMain.txtSharyoHontaiKakaku, "1000000")
         ObjDriver.OnShown(Of f_SetTax)(
             Sub(f)
                 f.txtTaxRitsu.Text = "101"
@@ -157,7 +149,7 @@ Public Class SettingsTests
             End Sub)
         ObjDriver.OnShown(Of f_SetAccLine)(
             Sub(f)
-                ScreenTests.S_Call(f, "P_Selected", 0)
+                S_Call(f, "P_Selected", 0)
                 f.CmdExit.PerformClick()
             End Sub)
         Call P_MentenanceStart("mSetEtcFuzoku")
@@ -202,12 +194,11 @@ Public Class SettingsTests
         Assert.Equal("2", PubStr新中区分(1))
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ObjMain.Close()
+    Public Overrides Sub Dispose()
         For Each ObjFile In ObjKept
             If ObjFile.Value Is Nothing Then File.Delete(ObjFile.Key) Else File.WriteAllBytes(ObjFile.Key, ObjFile.Value)
         Next
-        ObjDriver.Dispose()
+        MyBase.Dispose()
     End Sub
 
 End Class

@@ -7,7 +7,7 @@ Imports System.Reflection
 ''' message box and presses Yes (or OK), or No when Yes is False, picks Folder in a folder dialog,
 ''' and runs the steps given with OnShown when a window of that kind opens.
 ''' </summary>
-Friend Class DialogDriver
+Public Class DialogDriver
     Implements IDisposable
 
     Public ReadOnly Messages As New List(Of String)
