@@ -73,14 +73,10 @@ Public Class fNiniHoken
         Call S_Total()
     End Sub
 
-    Private Function P_Kin() As TextBox()
-        Return New TextBox() {txtSharyoKin, txtTojoshaKin}
-    End Function
-
     Private Sub S_Total()
         Dim DecTotal As Decimal = 0
 
-        For Each ObjText As TextBox In P_Kin()
+        For Each ObjText As TextBox In New TextBox() {txtSharyoKin, txtTojoshaKin}
             If IsNumeric(ObjText.Text) Then DecTotal = DecTotal + CDec(ObjText.Text)
         Next
         lblTotal.Text = P_NumFormatVB(DecTotal, "#,##0")
