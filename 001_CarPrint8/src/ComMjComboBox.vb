@@ -314,6 +314,7 @@ Error_Renamed:
                 End If
             Loop
         Catch ex As Exception
+            FileClose(1)
             Exit Sub
         End Try
 
@@ -869,6 +870,7 @@ Error_Renamed:
             ' before the failure.
             TmpStr1 = TmpMsg & Chr(13) & Chr(10) & "S_SetComboBox_HaikiryoUnit (*3)" & Chr(13) & Chr(10) & ex.Message
             Call MidaVoMsgBox.S_MsgBox(TmpStr1, "S", 1)
+            If sr IsNot Nothing Then sr.Close()
             Exit Sub
         End Try
 
