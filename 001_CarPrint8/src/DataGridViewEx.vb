@@ -17,7 +17,7 @@ Public Class DataGridViewEx
     Protected Overrides Function ProcessDataGridViewKey( _
                   ByVal e As System.Windows.Forms.KeyEventArgs) As Boolean
         ' This handles Enter when it arrives as a grid key, not as a dialog key.
-        If e.KeyCode = Keys.Enter Then Return ProcessTabKey(e.KeyCode)
+        If e.KeyCode = Keys.Enter Then Return ProcessTabKey(e.KeyData)
         Return MyBase.ProcessDataGridViewKey(e)
     End Function
 End Class
