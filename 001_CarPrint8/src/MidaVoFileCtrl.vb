@@ -140,12 +140,11 @@ Module MidaVoFileCtrl
         VersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(InStrFullFileName)
 
         '戻り値返還
-        PubStrVerMajor = VersionInfo.FileMajorPart
-        ' These fields get the file version parts, not the product version parts, so they can
-        ' disagree with the returned text.
-        PubStrVerMinor = VersionInfo.FileMinorPart
-        PubStrVerBuild = VersionInfo.FileBuildPart
-        PubStrVerRevision = VersionInfo.FilePrivatePart
+        PubStrVerMajor = VersionInfo.ProductMajorPart
+        ' These fields get the product version parts.
+        PubStrVerMinor = VersionInfo.ProductMinorPart
+        PubStrVerBuild = VersionInfo.ProductBuildPart
+        PubStrVerRevision = VersionInfo.ProductPrivatePart
 
         PsReturnValue = VersionInfo.ProductVersion
 
@@ -153,8 +152,8 @@ Module MidaVoFileCtrl
     End Function
 
     ''' <summary>
-    ''' Assembly.LoadFile loads the file into this process and throws for a file that is not a .NET
-    ''' assembly.
+    ''' AssemblyName.GetAssemblyName reads the version without loading the file into this process and
+    ''' throws for a file that is not a .NET assembly.
     ''' </summary>
     Public Function P_GetAssemblVersion(ByVal InStrFullFileName As String) As String
 
@@ -177,7 +176,7 @@ Module MidaVoFileCtrl
         End With
 
         'ファイルバージョンを取得
-        BuffVersion = System.Reflection.Assembly.LoadFile(InStrFullFileName).GetName.Version
+        BuffVersion = System.Reflection.AssemblyName.GetAssemblyName(InStrFullFileName).Version
 
         PsTemp = BuffVersion.Major & "." _
                        & BuffVersion.Minor & "." _
