@@ -570,6 +570,7 @@ ErrSub:
 		' Blocks the calling thread until the started program exits, so the hidden form does no
 		' message processing meanwhile.
 		Proc01.WaitForExit()
+		Proc01.Dispose()
 		' Restored in this order so the form is usable and in front once control returns.
 		InFormObject.Enabled = True
 		InFormObject.Show()
