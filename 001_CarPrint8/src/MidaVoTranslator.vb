@@ -107,9 +107,12 @@ Module MidaVoTranslator
 
         ' The first line is read only to choose the layout. The file is opened again below so the
         ' loop starts from the ID line.
-        FileOpen(1, PubStrCurrentPath & "CarPrn01.dat", OpenMode.Input, OpenAccess.Read)
-        StrReadLine = LineInput(1)
-        FileClose(1)
+        StrReadLine = ""
+        If File.Exists(PubStrCurrentPath & "CarPrn01.dat") Then
+            FileOpen(1, PubStrCurrentPath & "CarPrn01.dat", OpenMode.Input, OpenAccess.Read)
+            StrReadLine = LineInput(1)
+            FileClose(1)
+        End If
 
         ReDim StrReadBufferWork(0)
         ReDim StrReadBuffer(0)
@@ -144,7 +147,7 @@ Module MidaVoTranslator
                         End If
 
                         '第２引数、複数の割増率
-                        If IsNumeric(Mid$(StrReadLine, 4, 7)) Then
+                        If IsNumeric(Mid$(StrReadLine, 12, 2)) Then
                             StrReadBuffer(IntCount - 1) = P_NumFormatVB(CDbl(Mid$(StrReadLine, 12, 2)), "00.0000")
                         Else
                             StrReadBuffer(IntCount - 1) = "0"
@@ -184,7 +187,7 @@ Module MidaVoTranslator
 
         '標準値を返す ※括弧内でバージョン毎の数値を入力
         StrRitsu = "01.7600,02.7700,03.2800,04.0500,04.8200,05.3300,06.3700,07.9400,09.5200,11.1200,12.7300,14.3600,16.0000"
-        StrRitsu = StrRitsu & "00,00,00,00,00"
+        StrRitsu = StrRitsu & ",00,00,00,00,00"
         StrBonusRound = "01,01,02,02,03,03,04,05,06,07,08,09,10,00,00,00,00,00"
         OutStrRitsu = StrRitsu
         OutStrBonusRound = StrBonusRound
@@ -227,7 +230,7 @@ Module MidaVoTranslator
             IntCount = 0
             BlnReadEOF = False                                                             'readEOF初期化
 
-            Do Until BlnReadEOF = True
+            Do Until BlnReadEOF = True Or EOF(1)
                 Do Until EOF(1)
                     StrReadBuffer_CarPrn06 = LineInput(1)
                     Select Case IntCount
@@ -531,10 +534,10 @@ Module MidaVoTranslator
                         StrTmpArray(0) = P_StringDecode(Trim(StrTmpArray(0) & Space(1)))   '車種名格納
                         StrTmpArray(1) = P_StringDecode(Trim(StrTmpArray(1) & Space(1)))   '車種キー格納
 
-                        ' A blank name writes the placeholder into the current slot and does not
+                        ' A blank name is replaced by the placeholder, is not stored and does not
                         ' advance IntCount3.
                         If Trim(StrTmpArray(0) & Space(1)) = "" Then
-                            StrReadBufferWorkCarName(IntCount3) = "　未設定　"
+                            StrTmpArray(0) = "　未設定　"
                         Else
                             ' Entries already named with the placeholder are not stored, so they
                             ' are never counted.

@@ -84,6 +84,10 @@ Public Class SettingsTests
         Dim ObjReport As New Rpt_EstAE02
         ObjReport.Run()
         Assert.Contains(ObjReport.Document.Pages(0).Items, Function(x) x.Text.Contains("大阪府大阪市北区梅田１－１"))
+
+        ' An empty company file leaves the details blank instead of holding up the print.
+        File.WriteAllText(PubStrCurrentPath & PubCn_CarPrn06, "")
+        Assert.True(Threading.Tasks.Task.Run(AddressOf P_JishaJohoRead).Wait(5000))
     End Sub
 
     <Fact>
