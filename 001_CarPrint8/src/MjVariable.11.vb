@@ -28,7 +28,7 @@ Partial Module MjVariable
         Public flags As Integer
         Public nFileOffset As Short
         Public nFileExtension As Short
-        Public IpstrDefExt As Short
+        Public IpstrDefExt As String
         Public ICustData As Integer
         Public IpfnHook As Integer
         Public IpTemplateName As String
