@@ -58,7 +58,7 @@ Partial Module MjVariable
         PubDecTokubetsuKin(1) = faMain.lblFuzokuTokubetsuKin.Text
         PubDecTokubetsuTaxKin(1) = faMain.lblFuzokuTokubetsuTaxKin.Text
         PubStr予備2(1) = faMain.txtYobi2Nm.Text
-        PubDecYobi2Money(1) = faMain.txtYobi2Money.Text
+        If Not IsNumeric(faMain.txtYobi2Money.Text) Then PubDecYobi2Money(1) = 0 Else PubDecYobi2Money(1) = faMain.txtYobi2Money.Text
         PubDblYobi2TaxRitsu(1) = faMain.txtYobi2TaxRitsu.Text
         PubDecYobi2TaxKin(1) = faMain.lblYobi2TaxKin.Text
 
@@ -70,11 +70,11 @@ Partial Module MjVariable
         PubDecShohiyoKazeiTotalKin(1) = faMain.lblShohiyouKazeiKinKei.Text
         PubDecShohiyoHikazeiTotalKin(1) = faMain.lblShohiyouHiKazeiKinKei.Text
 
-        PubDecW現金(1) = faMain.txtPayGenkin.Text
-        PubDecW申込金(1) = faMain.txtPayMousikomiKin.Text
+        If Not IsNumeric(faMain.txtPayGenkin.Text) Then PubDecW現金(1) = 0 Else PubDecW現金(1) = faMain.txtPayGenkin.Text
+        If Not IsNumeric(faMain.txtPayMousikomiKin.Text) Then PubDecW申込金(1) = 0 Else PubDecW申込金(1) = faMain.txtPayMousikomiKin.Text
         PubStr申込金日付(1) = faMain.txtDateRequest.Text
 
-        PubDecW下取車価格(1) = faMain.txtPayShitadoriCarKin.Text
+        If Not IsNumeric(faMain.txtPayShitadoriCarKin.Text) Then PubDecW下取車価格(1) = 0 Else PubDecW下取車価格(1) = faMain.txtPayShitadoriCarKin.Text
 
         ' 残債額 is not read from the screen here, so it must already hold its value. Example: 残債額
         ' 300,000 + 価格 500,000 = 査定額 800,000.
@@ -87,7 +87,7 @@ Partial Module MjVariable
         End If
         PubDecW頭金合計(1) = faMain.lblPayAtamaKin.Text
         PubDecW割賦元金(1) = faMain.lblPayKappuKin.Text
-        PubDecWご予算(1) = faMain.txtGoyosanKin.Text
+        If Not IsNumeric(faMain.txtGoyosanKin.Text) Then PubDecWご予算(1) = 0 Else PubDecWご予算(1) = faMain.txtGoyosanKin.Text
         PubDecW支払金合計(1) = faMain.lblPayTotalKin.Text
 
         PubStrW氏名(1) = faMain.txtCustomerName.Text
