@@ -439,8 +439,8 @@ Partial Module MjVariable
                 If IsNumeric(PubDecShitadoriSateiryo(1)) = True Then
                     DblSHP_Temp_KJ_SharyoHontaiKakaku = PubDecShitadoriSateiryo(1)
 
-                    IntNewTaxKin = P_GetShohizeigaku(DblSHP_Temp_KJ_SharyoHontaiKakaku, PubDblShohiyouKazeiTaxRitsu(1), InIntNewTaxHasuShori, "0")
-                    PubDecShitadoriSateiryo(1) = DblSHP_Temp_KJ_SharyoHontaiKakaku + IntNewTaxKin
+                    IntNewTaxKin = P_GetShohizeigaku(DblSHP_Temp_KJ_SharyoHontaiKakaku, DblShohiyoTaxRitsu, InIntOldTaxHasuShori, InIntOldTaxShori)
+                    PubDecShitadoriSateiryo(1) = DblSHP_Temp_KJ_SharyoHontaiKakaku - IntNewTaxKin
                 Else
                     PubDecShitadoriSateiryo(1) = 0
                 End If

@@ -113,6 +113,15 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub FromTaxIncludedToTaxAddedTheOldTaxIsTakenOutOfEachTaxedFee()
+        PubDecNoshaHiyo(1) = 11000
+        PubDecShitadoriSateiryo(1) = 11000
+        Assert.True(P_ReCalc_fMain_TaxShoriChange(10, 1, 0, 10, 0, 0))
+        Assert.Equal(10000D, PubDecNoshaHiyo(1))
+        Assert.Equal(10000D, PubDecShitadoriSateiryo(1))
+    End Sub
+
+    <Fact>
     Public Sub AFeeDefaultIsKeptAndFilledInByF5AndALongTaxNameIsRefused()
         S_Keep(PubCn_CarPrn04)
         ObjDriver.OnShown(Of f_SetShokeihi)(
