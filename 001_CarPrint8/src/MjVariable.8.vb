@@ -77,10 +77,8 @@ Partial Module MjVariable
         End If
 
         On Error GoTo Err_Renamed
-        ' The second On Error statement turns off the handler set by the first. From here an
-        ' exception while opening or writing the file passes to the caller instead of being caught
-        ' in this function.
-        On Error GoTo 0
+        ' From here an exception while opening or writing the file is caught by the handler at the
+        ' end of this function, which closes the file if it was opened and returns False.
         'StreamWriterオブジェクトにテキストファイルを指定
         objStreamW = New System.IO.StreamWriter(InStrWriteFileName, False, System.Text.Encoding.GetEncoding("unicode"))
 
@@ -1081,6 +1079,7 @@ Err_Renamed:
         ' 例外処理
         Call MsgBox(ErrorToString(Err.Number) & vbCr & CStr(Err.Number))                       '例外情報表示
         P_WorkWrite = False
-        Resume
+        If Not objStreamW Is Nothing Then objStreamW.Close()
+        Exit Function
     End Function
 End Module
