@@ -163,7 +163,7 @@ Partial Module MjVariable
 
     Declare Function GetActiveWindow Lib "user32" () As Integer
 
-    Declare Function GetCurrentDirectory Lib "kernel32" Alias "GetCurrentDirectoryA" (ByRef ByValnBufferLength As Integer, ByVal lpBuffer As String) As Integer
+    Declare Function GetCurrentDirectory Lib "kernel32" Alias "GetCurrentDirectoryA" (ByVal ByValnBufferLength As Integer, ByVal lpBuffer As String) As Integer
 
     ''' <summary>
     ''' The "A" entry points take ANSI strings. A Declare without Unicode or Auto marshals String as
