@@ -59,7 +59,7 @@ Module Module1
         Dim flags As Integer                  'ダイアログボックスの属性
         Dim nFileOffset As Short          '選択されたファイルのパス名中のファイル名の位置（0から始まるオフセット）
         Dim nFileExtension As Short       '選択されたファイルのパス名中の拡張子の位置（同上）
-        Dim IpstrDefExt As Short          '拡張子の入力が省略されている場合、追加される拡張子
+        Dim IpstrDefExt As String         '拡張子の入力が省略されている場合、追加される拡張子
         Dim ICustData As Integer              'フックプロシージャへ渡すデータ
         Dim IpfnHook As Integer               'インスタンスハンドル
         Dim IpTemplateName As String         'ダイアログテンプレートの名前（MS-DOSファイル名）
@@ -71,7 +71,7 @@ Module Module1
     ''' </summary>
     Public Declare Function GetComputerName Lib "kernel32" Alias "GetComputerNameA" (ByVal lpBuffer As String, ByRef nSize As Integer) As Integer
     Public Declare Function GetActiveWindow Lib "user32" () As Integer
-    Public Declare Function GetCurrentDirectory Lib "kernel32" Alias "GetCurrentDirectoryA" (ByRef ByValnBufferLength As Integer, ByVal lpBuffer As String) As Integer
+    Public Declare Function GetCurrentDirectory Lib "kernel32" Alias "GetCurrentDirectoryA" (ByVal ByValnBufferLength As Integer, ByVal lpBuffer As String) As Integer
 
     Public Declare Function GetOpenFileName Lib "comdlg32.dll" Alias "GetOpenFileNameA" (ByRef pOpenfilename As OPENFILENAME) As Integer
     Public Declare Function GetSaveFileName Lib "comdlg32.dll" Alias "GetSaveFileNameA" (ByRef pOpenfilename As OPENFILENAME) As Integer
@@ -453,7 +453,7 @@ ERR_Renamed:
                 End If
             End If
         End While
-        P_GetZeiritu = Pdblzeiritsu
+        P_GetZeiritu = PubCDbl税率
         Dim IntFileNo() As Integer
         ReDim IntFileNo(0)
         IntFileNo(0) = 1
@@ -614,7 +614,7 @@ ERR_Renamed:
         '  下取車価格
         PubDecW下取車価格(W_Rec) = PubDecW下取車査定額(W_Rec) - PubDecW下取車残債額(W_Rec)
         '下取車取引区分でクリアするのをやめる
-        If PubStr課税事業者区分(W_Rec) = 0 Then
+        If Val(PubStr課税事業者区分(W_Rec)) = 0 Then
             ' A flag of 0 means the trade-in carries no tax. Otherwise the tax is the assessed
             ' value times the vehicle rate over 100, passed to P_Round with 0 places; for example
             ' 500,000 at 10 gives 50,000. The total tax above used the value held before this
