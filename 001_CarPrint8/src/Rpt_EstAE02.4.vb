@@ -240,7 +240,7 @@ Partial Public Class Rpt_EstAE02
             Me.lblShuHukuReki.Text = ""
         End If
         ' Only the value 2 hides lblShuText; every other value shows it.
-        If PubStrShuHukuUmu(1) = 2 Then
+        If IsNumeric(Trim(PubStrShuHukuUmu(1) & Space(1))) AndAlso PubStrShuHukuUmu(1) = 2 Then
             Me.lblShuText.Visible = False
         Else
             Me.lblShuText.Visible = True
@@ -565,8 +565,8 @@ Partial Public Class Rpt_EstAE02
         ' When the end value is not a date nothing is appended, and the label then holds only the
         ' start part.
         If P_IsDate(Trim(PubStrW支払満了日付(1) & Space(1)) & "/01") = True Then
-            If Trim(WorkStr) <> "" Then
-                Dim strPrintTempWK As String = P_DateFormat2(PubStrW支払満了日付(1) & "/01", 2)
+            Dim strPrintTempWK As String = P_DateFormat2(PubStrW支払満了日付(1) & "/01", 2)
+            If Trim(strPrintTempWK) <> "" Then
                 strPrintTempWK = strPrintTempWK.Replace("/", vbTab)
                 strPrint = strPrintTempWK.Split( vbTab)
                 strWork = strWork & Space(6) & strPrint(0) & Space(4) & strPrint(1)
