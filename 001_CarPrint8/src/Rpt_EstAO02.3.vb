@@ -246,7 +246,7 @@ Partial Public Class Rpt_EstAO02
             lblShuHukuReki.Text = ""
         End If
         ' Only the value 2 hides lblShuText; other numeric values show it.
-        If PubStrShuHukuUmu(1) = 2 Then
+        If IsNumeric(Trim(PubStrShuHukuUmu(1) & Space(1))) AndAlso PubStrShuHukuUmu(1) = 2 Then
             lblShuText.Visible = False
         Else
             lblShuText.Visible = True
@@ -528,8 +528,8 @@ Partial Public Class Rpt_EstAO02
 
         If P_IsDate(Trim(PubStrW支払満了日付(1) & Space(1)) & "/01") = True Then
             '日付が空白ではないとき
+            strWork = P_DateFormat2(PubStrW支払満了日付(1) & "/01", 2)        '支払期間
             If Trim(strWork) <> "" Then
-                strWork = P_DateFormat2(PubStrW支払満了日付(1) & "/01", 2)        '支払期間
                 strWork = strWork.Replace("/", vbTab)       '文字列の、/を、vbTabにreplaceし、後の処理で利用します。
                 strDay = strWork.Split(vbTab)
 
