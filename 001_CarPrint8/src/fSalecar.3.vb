@@ -237,7 +237,11 @@ Partial Friend Class fSalecar
         PubStr排気量単位(1) = CmbHaikiryoUnit.Text
 
 
-        PubIntドア(1) = CInt(Fix(txtDoor.Text))
+        If IsNumeric(Trim(txtDoor.Text & Space(1))) Then
+            PubIntドア(1) = CInt(Fix(txtDoor.Text))
+        Else
+            PubIntドア(1) = 0
+        End If
 
         PubStr変速器(1) = CmbHensokuki.Text
         PubStr型式(1) = txtKatashiki.Text
@@ -245,8 +249,16 @@ Partial Friend Class fSalecar
 
         ' The text may hold thousands separators written by Text_Leave, for example "1,234". CDec
         ' reads that as 1234.
-        PubDecSharyoHontaiKin(1) = CDec(txtSharyoHontaiKin.Text)
-        PubDec自動車取得税(1) = CDec(txtJidoushaShtokuTaxkin.Text)
+        If IsNumeric(Trim(txtSharyoHontaiKin.Text & Space(1))) Then
+            PubDecSharyoHontaiKin(1) = CDec(txtSharyoHontaiKin.Text)
+        Else
+            PubDecSharyoHontaiKin(1) = 0
+        End If
+        If IsNumeric(Trim(txtJidoushaShtokuTaxkin.Text & Space(1))) Then
+            PubDec自動車取得税(1) = CDec(txtJidoushaShtokuTaxkin.Text)
+        Else
+            PubDec自動車取得税(1) = 0
+        End If
 
         PubStr陸運局(1) = CmbRikuunKyoku.Text
         PubStr番号1(1) = txtNumber1.Text

@@ -15,7 +15,7 @@ Public Class ScreenTests
                     f.ActiveControl = ObjBox
                     S_Call(f, "fSalecar_KeyDown", f, New KeyEventArgs(Keys.Control Or Keys.F5))
                 Next
-                S_Enter(f, f.txtSharyoHontaiKin, "1800000")
+                S_Enter(f, f.txtSharyoHontaiKin, "1800000", f.txtDoor, "")
                 f.CmdExit.PerformClick()
             End Sub)
 
@@ -26,6 +26,8 @@ Public Class ScreenTests
         Assert.Equal("1,800,000", ObjMain.txtSharyoHontaiKakaku.Text)
         Assert.Equal("180,000", ObjMain.lblSharyoHontaiTaxKin.Text)
         Assert.Equal("1,980,000", ObjMain.lblSogokeiZeikomiKin.Text)
+        Assert.Contains("ドアが未設定ですが、よろしいですか？", ObjDriver.Messages.Last())
+        Assert.Equal(0, PubIntドア(1))
     End Sub
 
     <Fact>
