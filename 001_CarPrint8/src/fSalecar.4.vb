@@ -482,7 +482,11 @@ Partial Friend Class fSalecar
         w_ctl.BackColor = Color.White '(背景色クリア)
         If Trim(w_ctl.text & VB.Space(1)) <> "" Then
             w_ctl.text = Trim(w_ctl.text & VB.Space(1))
-            IsNumeric(w_ctl.text)
+            If IsNumeric(w_ctl.text) = False Then
+                w_ctl.BackColor = Color.Red
+                w_ctl.Focus()
+                w_msg2 = w_msg2 + "排気量は数値を設定して下さい。" + VB.vbCrLf
+            End If
         End If
 
 
