@@ -54,7 +54,7 @@ Partial Friend Class fShokeihi
         Dim SKaiteicar3 As String
 
         ' The three trade-in cost texts are captured before the loops below can overwrite them.
-        ' The prompts further down compare against these captured values, and a Yes answer writes
+        ' The prompts further down compare against these captured values, and a No answer writes
         ' them back.
         SKaiteicar1 = Me.txtShitadoriCarTetudukiHiyo.Text & ""
         SKaiteicar2 = Me.txtShitadoriCarSateiRyo.Text & ""
@@ -110,13 +110,14 @@ Partial Friend Class fShokeihi
         On Error GoTo Err_KiteiSet
         If Not IsNumeric(SKaiteicar1) Then SKaiteicar1 = "0"
         If Not IsNumeric(SKaiteicar2) Then SKaiteicar2 = "0"
+        If Not IsNumeric(SKaiteicar3) Then SKaiteicar3 = "0"
         ' VB And/Or do not short-circuit, so all three texts are converted to numbers on every
-        ' call. A blank or non-numeric trade-in box therefore raises an error, and the handler
-        ' runs without recalculating. This branch also needs the trade-in car name and type to be
+        ' call. Val reads a blank or non-numeric trade-in box as zero, so no error is raised.
+        ' This branch also needs the trade-in car name and type to be
         ' blank and both normalized captured values to be "0".
         If Trim(PubStr下取車名(1) & Space(1)) = "" And Trim(PubStr下取車種(1) & Space(1)) = "" And SKaiteicar1 = "0" And _
             SKaiteicar2 = "0" And SKaiteicar3 = "0" And _
-            (Me.txtShitadoriCarTetudukiHiyo.Text <> 0 Or Me.txtShitadoriCarSateiRyo.Text <> 0 Or Me.txtShitadoriCarAzukariHoteiHiyo.Text <> 0) Then
+            (Val(Me.txtShitadoriCarTetudukiHiyo.Text & "") <> 0 Or Val(Me.txtShitadoriCarSateiRyo.Text & "") <> 0 Or Val(Me.txtShitadoriCarAzukariHoteiHiyo.Text & "") <> 0) Then
             If P_MsgYorN("下取車が未設定です。" & vbCrLf & _
                             "下取車代行費用・下取車査定料・下取車預り法定費用の規定値を設定して宜しいですか？", 1, 1, 1) Then
                 Me.txtShitadoriCarTetudukiHiyo.Text = SKaiteicar1 & ""
