@@ -506,7 +506,7 @@ SequenceErrorHandler1:
 							objTextBox.Text = MidaVoStringProc.P_DateFormat(4, Trim(objTextBox.Text & Space(1)))
 						End If
 
-					Case txtShitadoriCarSateiryokin.Name, txtShitadoriCarDaikoHiyo.Name, txtShitadoriCarAzukariHoteiHiyo.Name, txtShitadoriCarSokoKyori.Name, txtShitadoriCarJibaisekiZan.Name, txtShitadoriCarJidoshaZeiZan.Name, txtShitadoriRecycleKin.Name, txtShitadoriCarZansaigaku.Name, txtShitadoriCarTax.Name, txtShitadoriCarSateigaku.Name, txtShitadoriCarTaxRitsu.Name
+					Case txtShitadoriCarSateiryokin.Name, txtShitadoriCarDaikoHiyo.Name, txtShitadoriCarAzukariHoteiHiyo.Name, txtShitadoriCarSokoKyori.Name, txtShitadoriCarJibaisekiZan.Name, txtShitadoriCarJidoshaZeiZan.Name, txtShitadoriRecycleKin.Name, txtShitadoriCarZansaigaku.Name, txtShitadoriCarTax.Name, txtShitadoriCarSateigaku.Name
 						If VB.IsNumeric(Trim(objTextBox.Text & Space(1))) = True Then
 							' Thousands separators are added, for example "15000" becomes
 							' "15,000".
