@@ -159,7 +159,7 @@ ERROR_TERMINATE:
                     '下取車種のチェック
                     If PubStr下取車種(1) <> txtShidaroriCarShashu.Text Then Exit Function
                     '元号(和暦)データ(年式見出)のチェック
-                    If PubStr下取車年式元号(1) <> CStr(CmbShitadoriCarGengo.SelectedIndex) Then Exit Function
+                    If P_GengoIndex(PubStr下取車年式元号(1)) <> CmbShitadoriCarGengo.SelectedIndex Then Exit Function
                     '下取車年式のチェック
                     If PubStr下取車年式(1) <> txtShitadoriCarNenshiki.Text Then Exit Function
                     '下取車型式のチェック
@@ -230,6 +230,23 @@ ERROR_TERMINATE:
                     End If
                 End If
             End If
+        End If
+    End Function
+    ''' <summary>
+    ''' Returns the era combo index that P_FormSet selects for a stored era code.
+    ''' </summary>
+    Private Function P_GengoIndex(ByVal strGengo As String) As Integer
+        If IsNumeric(Trim(strGengo & Microsoft.VisualBasic.Space(1))) Then
+            P_GengoIndex = CInt(Fix(Trim(strGengo & Microsoft.VisualBasic.Space(1))))
+        Else
+            Select Case strGengo
+                Case "S"
+                    P_GengoIndex = 1
+                Case "H"
+                    P_GengoIndex = 2
+                Case Else
+                    P_GengoIndex = 0
+            End Select
         End If
     End Function
 #End Region
