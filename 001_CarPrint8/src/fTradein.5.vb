@@ -119,6 +119,7 @@ Partial Friend Class fTradein
 		'年式=====================================================================
 		With txtShitadoriCarNenshiki
 			.BackColor = System.Drawing.Color.White
+			CmbShitadoriCarGengo.BackColor = System.Drawing.Color.White
 
 			If VB.Trim(.Text & Space(1)) <> "" Then
 				If VB.IsNumeric(VB.Trim(.Text & Space(1))) = False Then
