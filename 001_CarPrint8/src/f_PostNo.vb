@@ -43,8 +43,8 @@ Friend Class f_PostNo
     End Sub
 
     ''' <summary>
-    ''' Activated fires each time the form regains focus. Case 1 is guarded by ObjErrMsgFlg so its
-    ''' message shows once; case 2 has no guard and shows again on every activation.
+    ''' Activated fires each time the form regains focus. Cases 1 and 2 are guarded by ObjErrMsgFlg
+    ''' so their message shows once.
     ''' </summary>
     Private Sub PostNo_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
         Select Case FlgStatus
@@ -72,15 +72,20 @@ Friend Class f_PostNo
             Case 2
                 '該当の郵便番号がない
 
-                strMsg = "対象データは０件です。"
-                ' strMsg is overwritten here, so case 1's text is gone once this has run.
-                MidaVoMsgBox.S_MsgBox(strMsg, "I", 1)
+                If Not ObjErrMsgFlg Then
+                    ObjErrMsgFlg = True
 
-                '閉じるボタンにフォーカスを設定
-                CmdExit.Focus()
+                    strMsg = "対象データは０件です。"
+                    ' strMsg is overwritten here, so case 1's text is gone once this has run.
+                    MidaVoMsgBox.S_MsgBox(strMsg, "I", 1)
 
-                '使用しない郵便番号リストを使用不可にする。
-                List1.Enabled = False
+                    '閉じるボタンにフォーカスを設定
+                    CmdExit.Focus()
+
+                    '使用しない郵便番号リストを使用不可にする。
+                    List1.Enabled = False
+
+                End If
 
         End Select
 
@@ -459,8 +464,8 @@ Err_Renamed:
 
 
     ''' <summary>
-    ''' P_Selected returns False only when the user declines replacing the address, and it has
-    ''' already closed the form in that case.
+    ''' P_Selected returns False when nothing could be copied, or when the user declines replacing
+    ''' the address, and it has already closed the form in the latter case.
     ''' </summary>
     Private Sub List1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles List1.Click
 
@@ -582,7 +587,7 @@ Err_Renamed:
 
 
         Catch ex As Exception
-
+            Exit Function
         End Try
 
         P_Selected = True

@@ -122,6 +122,15 @@ Public Class ScreenTests
         ObjMain.txtCustomerPostNo.Text = "900-0001"
         ObjMain.CmdPostNo.PerformClick()
         Assert.StartsWith("郵便番号辞書ファイルが存在しません。", ObjDriver.Messages.Last())
+
+        ' A code with no row says so once, however often the window is activated again.
+        PubStrCurrentPostNo = "100-9999"
+        Using f As New f_PostNo
+            f.Show()
+            S_Call(f, "PostNo_Activated", f, EventArgs.Empty)
+            S_Call(f, "PostNo_Activated", f, EventArgs.Empty)
+        End Using
+        Assert.Single(ObjDriver.Messages, "対象データは０件です。")
     End Sub
 
 End Class
