@@ -151,6 +151,7 @@ Partial Public Class f_SelJidoshaZei
             Me.TextEditCtrl = CType(e.Control, DataGridViewTextBoxEditingControl)
 
             'イベントハンドラを追加
+            RemoveHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
             AddHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
         End If
 
@@ -174,7 +175,6 @@ Partial Public Class f_SelJidoshaZei
             ' swallowed.
             Case ControlChars.Back, _
             "0"c To "9"c
-            Case Chr(Keys.NumPad0) To Chr(Keys.NumPad9)
             Case Else
                 e.Handled = True
 
@@ -196,7 +196,7 @@ Partial Public Class f_SelJidoshaZei
         If ObjBlnMenteMode = True Then
             '設定モードの時
 
-            If Not IsNumeric(e.FormattedValue.ToString()) Then
+            If e.ColumnIndex >= 6 AndAlso e.ColumnIndex <= 18 AndAlso Not IsNumeric(e.FormattedValue.ToString()) Then
                 ' Cancelling keeps the user in the cell until the text is numeric.
                 DataGridViewEx1.Rows(e.RowIndex).ErrorText = "数値を設定して下さい。"
                 ' MsgBoxで表示
@@ -209,7 +209,7 @@ Partial Public Class f_SelJidoshaZei
 
     Private Sub DataGridViewEx1_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewEx1.CellValidated
 
-        If ObjBlnMenteMode = True Then
+        If ObjBlnMenteMode = True AndAlso e.ColumnIndex >= 6 AndAlso e.ColumnIndex <= 18 Then
 
             If IsNumeric(DataGridViewEx1.Item(e.ColumnIndex, e.RowIndex).Value) = True Then
 
@@ -700,40 +700,45 @@ Partial Public Class f_SelJidoshaZei
     End Sub
 
     ''' <summary>
-    ''' Each grid row becomes one tab-separated string of the thirteen amount columns 6 to 18. This
-    ''' runs only when the grid holds the new table.
+    ''' Each grid row writes its amount columns 6 to 18 back into its matching record of the work
+    ''' array. This runs only when the grid holds the new table.
     ''' </summary>
     Private Sub S_SetGridToWork()
-        Dim IntI As Integer
-        Dim IntJ As Integer
-        Dim StrWork As String
-
         'Worksheet移動（選択時は前の車種から読込先にデータ退避）
         Call S_GridMoveCurrentCell(Me.DataGridViewEx1)
         If ObjBlnNowViewNew = True Then
-            For IntI = 0 To DataGridViewEx1.RowCount - 1
-                StrWork = ""
-                If ObjBlnNowViewNew = True Then
-                    If IntI <= UBound(ObjStrNewJidoshaZeiWork) Then
-                        For IntJ = 6 To 18
-                            StrWork = StrWork & Trim(DataGridViewEx1.Item(IntJ, IntI).Value & "")
-                            If IntJ <> 18 Then StrWork = StrWork & ControlChars.Tab
-                        Next
-                        ObjStrNewJidoshaZeiWork(IntI) = StrWork
-                    End If
-                Else
-                    If IntI <= UBound(ObjStrOldJidoshaZeiWork) Then
-                        For IntJ = 6 To 18
-                            StrWork = StrWork & Trim(DataGridViewEx1.Item(IntJ, IntI).Value & "")
-                            If IntJ <> 18 Then StrWork = StrWork & ControlChars.Tab
-                        Next
-                        ObjStrOldJidoshaZeiWork(IntI) = StrWork
-                    End If
-                End If
-            Next
+            If ObjBlnNowViewNew = True Then
+                Call S_SetRowsToRecords(ObjStrNewJidoshaZeiWork)
+            Else
+                Call S_SetRowsToRecords(ObjStrOldJidoshaZeiWork)
+            End If
         End If
 
 
+    End Sub
+
+    Private Sub S_SetRowsToRecords(ByVal InStrWork() As String)
+        Dim IntI As Integer
+        Dim IntJ As Integer
+        Dim IntRow As Integer
+        Dim StrFields() As String
+
+        IntRow = 0
+        For IntI = 1 To UBound(InStrWork)
+            StrFields = InStrWork(IntI).Split(ControlChars.Tab)
+            If UBound(StrFields) >= 3 Then
+                If ObjStrSelectedCarType = Trim(StrFields(3) & "") Then
+                    If IntRow > DataGridViewEx1.RowCount - 1 Then Exit Sub
+                    For IntJ = 6 To 18
+                        If IntJ <= UBound(StrFields) Then
+                            StrFields(IntJ) = Trim(DataGridViewEx1.Item(IntJ, IntRow).Value & "")
+                        End If
+                    Next
+                    InStrWork(IntI) = String.Join(ControlChars.Tab, StrFields)
+                    IntRow = IntRow + 1
+                End If
+            End If
+        Next
     End Sub
 
     Private Function P_Update() As Boolean
@@ -782,10 +787,11 @@ Partial Public Class f_SelJidoshaZei
 
         Catch ExcError
             Debug.Print(ExcError.Message.ToString)
+            FileClose(1)
+            Exit Function
         End Try
 
-        ' This returns True whether or not the files were written; a write error is only printed
-        ' to Debug output.
+        ' This returns True only when both files were written; a write error returns False.
         P_Update = True
 
     End Function
