@@ -778,7 +778,7 @@ Partial Public Class f_SelJuryoZei
         ObjStrNewDatTblB(579) = "16140" & vbTab & "9" & vbTab & "13年経過車" & vbTab & "乗用(定員10人以下)" & vbTab & "事業用1.5t以下" & vbTab & "0" & vbTab & "0" & vbTab & "8100"
         ObjStrNewDatTblB(580) = "16140" & vbTab & "10" & vbTab & "13年経過車" & vbTab & "乗用(定員10人以下)" & vbTab & "事業用2t以下" & vbTab & "0" & vbTab & "0" & vbTab & "10800"
         ObjStrNewDatTblB(581) = "16140" & vbTab & "11" & vbTab & "13年経過車" & vbTab & "乗用(定員10人以下)" & vbTab & "事業用2.5t以下" & vbTab & "0" & vbTab & "0" & vbTab & "13500"
-        ObjStrNewDatTblB(582) = "16140" & vbTab & "12" & vbTab & "13年経過車" & vbTab & "乗用(定員10人以下)" & vbTab & "事業用3t以下" & vbTab & "0" & vbTab & "0" & vbTab & "15200"
+        ObjStrNewDatTblB(582) = "16140" & vbTab & "12" & vbTab & "13年経過車" & vbTab & "乗用(定員10人以下)" & vbTab & "事業用3t以下" & vbTab & "0" & vbTab & "0" & vbTab & "16200"
         ' 特種用途 自家用 here is 11400 per tonne, with 5700 for the last amount. At 25t: 285000 and
         ' 142500.
         ObjStrNewDatTblB(583) = "16140" & vbTab & "13" & vbTab & "13年経過車" & vbTab & "特種用途" & vbTab & "自家用1t以下" & vbTab & "0" & vbTab & "11400" & vbTab & "5700"
