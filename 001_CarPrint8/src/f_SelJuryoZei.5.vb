@@ -267,6 +267,7 @@ Partial Public Class f_SelJuryoZei
         ' the current cell changes in maintenance mode, not only after an edit. Cancelling keeps
         ' focus on the cell until it holds a number.
         If ObjBlnMenteMode = True Then
+            If e.ColumnIndex < 3 Then Exit Sub
             If IsNumeric(e.FormattedValue.ToString) Then Exit Sub
             DataGridViewEx1.Rows(e.RowIndex).ErrorText = "数値を設定して下さい。"
             Call S_MsgBox("数値を設定して下さい。", "S", 1)
@@ -282,6 +283,7 @@ Partial Public Class f_SelJuryoZei
     Private Sub DataGridViewEx1_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewEx1.CellValidated
 
         If ObjBlnMenteMode = True Then
+            If e.ColumnIndex < 3 Then Exit Sub
             If IsNumeric(DataGridViewEx1(e.ColumnIndex, e.RowIndex).Value) Then
                 DataGridViewEx1(e.ColumnIndex, e.RowIndex).Value = _
                         P_NumFormatVB(DataGridViewEx1(e.ColumnIndex, e.RowIndex).Value, "#,##0")
@@ -418,7 +420,7 @@ Partial Public Class f_SelJuryoZei
                 IntDataGrid = 0
                 For IntLoopCnt = 1 To UBound(ObjStrNewDatTblA)
                     ObjStrSplit = Split(ObjStrNewDatTblA(IntLoopCnt), vbTab)
-                    If UBound(ObjStrSplit) < 6 Then
+                    If UBound(ObjStrSplit) < 7 Then
                     Else
                         ' 型式、車種、値段はカンマ付き出力に変換
                         If Trim(ObjStrSplit(2) & "") = StrArgType2 Then         ' 
@@ -445,7 +447,7 @@ Partial Public Class f_SelJuryoZei
                 IntDataGrid = 0
                 For IntLoopCnt = 1 To UBound(ObjStrNewDatTblB)
                     ObjStrSplit = Split(ObjStrNewDatTblB(IntLoopCnt), vbTab)
-                    If UBound(ObjStrSplit) < 6 Then
+                    If UBound(ObjStrSplit) < 7 Then
                     Else
                         ' 型式、車種、値段はカンマ付き出力に変換
                         If Trim(ObjStrSplit(2) & "") = StrArgType2 Then
