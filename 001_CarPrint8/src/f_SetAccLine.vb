@@ -56,7 +56,7 @@ Friend Class f_SetAccLine
                                 ' F5 selects only while the grid has focus and the current cell is
                                 ' in the select button column, the same as clicking that button.
                                 If Me.ActiveControl.Name = DataGridView1.Name Then
-                                    If DataGridView1.CurrentCell.ColumnIndex = ObjDataGridView1.SEL_BTN Then
+                                    If DataGridView1.CurrentCell IsNot Nothing AndAlso DataGridView1.CurrentCell.ColumnIndex = ObjDataGridView1.SEL_BTN Then
                                         Call P_Selected(DataGridView1.CurrentCell.RowIndex)
                                     End If
                                 End If
