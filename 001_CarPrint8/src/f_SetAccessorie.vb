@@ -286,7 +286,7 @@ Friend Class f_SetAccessorie
 			End If
 			
 			'フォーマット変更
-			_付属品数_0.Text = MidaVoStringProc.P_NumFormatVB(VB.Int(_付属品数_0.Text), "#,##0" & WowVarF)
+			_付属品数_0.Text = MidaVoStringProc.P_NumFormatVB(CDbl(_付属品数_0.Text), "#,##0" & WowVarF)
 		End If
 		
 		'単価の誤りチェック
