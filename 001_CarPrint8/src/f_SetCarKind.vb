@@ -454,7 +454,9 @@ Public Class f_SetCarKind
             End If
         End If
 
+        colNo = DataGridViewEx1.CurrentCell.ColumnIndex
         TextEditCtrl = CType(e.Control, DataGridViewTextBoxEditingControl)
+        RemoveHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
         AddHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
 
     End Sub
@@ -476,8 +478,7 @@ Public Class f_SetCarKind
     Private Sub TextEditCtrl_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
 
         ' The filter acts only while colNo is 2 in edit mode or 3 in pick mode, the sort column of
-        ' each layout. Backspace, the digits and the characters from "`" to "i" pass; every other
-        ' character is dropped.
+        ' each layout. Backspace and the digits pass; every other character is dropped.
         If PubIntControl1 = 0 Then
             Select Case colNo
                 ' 数値のみ
@@ -485,7 +486,7 @@ Public Class f_SetCarKind
                     Select Case e.KeyChar
                         Case ChrW(8)
                             ' バックスペースは例外
-                        Case "0"c To "9"c, "`"c To "i"c
+                        Case "0"c To "9"c
                             ' 0~9まで
                         Case Else
 
@@ -499,7 +500,7 @@ Public Class f_SetCarKind
                     Select Case e.KeyChar
                         Case ChrW(8)
                             ' バックスペースは例外
-                        Case "0"c To "9"c, "`"c To "i"c
+                        Case "0"c To "9"c
                             ' 0~9まで
                         Case Else
 
@@ -732,7 +733,6 @@ Public Class f_SetCarKind
                         Else
                             ObjStrCarName(ObjIntTblMax) = P_GetStringLeft(strWork(0), ObjCnMaxLength)
                         End If
-                        ObjStrCarName(ObjIntTblMax) = P_GetStringLeft(strWork(0), ObjCnMaxLength)
                         ' 車種は少なくとも１つは設定される
                         ObjStrCarKindName(ObjIntTblMax) = P_GetStringLeft(strWork(1), ObjCnMaxLength)
 
