@@ -378,8 +378,10 @@ ErrorHandler:
                                                      Handles DataGridViewEx1.EditingControlShowing
         ' キーを押したときのイベントハンドラ
         TextEditCtrl = CType(e.Control, DataGridViewTextBoxEditingControl)
+        colNo = DataGridViewEx1.CurrentCell.ColumnIndex
         ' Every editable column in both layouts is a text box column, so the cast holds whenever
         ' an editor is shown.
+        RemoveHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
         AddHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
 
     End Sub
@@ -394,7 +396,6 @@ ErrorHandler:
                         ' any other character.
                         Case Chr(Keys.Back) '0x08 後退( < - )キー
                         Case "0"c To "9"c
-                        Case Chr(Keys.NumPad0) To Chr(Keys.NumPad9)
                         Case Else
                             e.Handled = True
                     End Select
@@ -405,7 +406,6 @@ ErrorHandler:
                     Select Case e.KeyChar
                         Case Chr(Keys.Back) '0x08 後退( < - )キー
                         Case "0"c To "9"c
-                        Case Chr(Keys.NumPad0) To Chr(Keys.NumPad9)
                         Case Else
                             e.Handled = True
                     End Select
@@ -437,7 +437,7 @@ ErrorHandler:
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
 
         ' ２列の入力チェック 
-        If e.ColumnIndex = ObjDataGridViewEx1.NUM_SORT Then
+        If MjVariable.PubIntControl1 = 0 AndAlso e.ColumnIndex = ObjDataGridViewEx1.NUM_SORT Then
             If IsNumeric(e.FormattedValue.ToString()) = False Then
                 Me.DataGridViewEx1.Rows(e.RowIndex).ErrorText = _
                         "数値を設定して下さい。"
@@ -468,7 +468,7 @@ ErrorHandler:
 
 
         'データをきちんとした形に変換
-        If e.ColumnIndex = ObjDataGridViewEx1.NUM_SORT Then
+        If MjVariable.PubIntControl1 = 0 AndAlso e.ColumnIndex = ObjDataGridViewEx1.NUM_SORT Then
             If IsNumeric(DataGridViewEx1.Item(ObjDataGridViewEx1.NUM_SORT, e.RowIndex).Value) Then
                 ObjStrData = P_NumFormatVB(DataGridViewEx1.Item(ObjDataGridViewEx1.NUM_SORT, e.RowIndex).Value, "0000000")
                 DataGridViewEx1.Item(ObjDataGridViewEx1.NUM_SORT, e.RowIndex).Value = ObjStrData
