@@ -159,7 +159,6 @@ Public Class f_SetHaikiryoUnit
                 Select Case e.KeyChar
                     Case ChrW(Keys.Back) To ChrW(Keys.Back)
                     Case ChrW(Keys.D0) To ChrW(Keys.D9)
-                    Case ChrW(Keys.NumPad0) To ChrW(Keys.NumPad9)
                     Case Else
                         'キャンセル
                         e.Handled = True
@@ -493,6 +492,7 @@ ErrFile:
         Call MidaVoMsgBox.S_MsgBox(msg, "S", 1)
         On Error Resume Next
         Call FileClose(1)
+        Sw.Close()
         '終了
         Me.Dispose()
         Exit Function
