@@ -104,6 +104,7 @@ Public Class f_SetHensokuki
         DataGridViewEx1.Sort(DataGridViewEx1.Columns(ObjDataGridViewEx1.NUM_SORT), System.ComponentModel.ListSortDirection.Ascending)
 
         ''--保存
+        On Error GoTo ErrRtn
         FileOpen(1, PubStrCurrentPath & "CarPrn09.dat", OpenMode.Output)
 
         For i = 0 To DataGridViewEx1.RowCount - 1
@@ -244,6 +245,7 @@ ErrRtn:
     ''-- 半角英数制御 2015/04/14
     Private Sub DataGridViewEx1_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewEx1.CellEnter
         ''-- 行エンター時の動作 2013/03/29
+        colNo = e.ColumnIndex
         Select Case e.ColumnIndex
             Case 0
                 ' The name column gets the IME switched off, and the sort column has it disabled
@@ -258,6 +260,7 @@ ErrRtn:
     Private Sub DataGridView1_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridViewEx1.EditingControlShowing
         ''-- 編集開始時のイベント 2013/03/29
         TextEditCtrl = CType(e.Control, DataGridViewTextBoxEditingControl)
+        RemoveHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
         AddHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
     End Sub
 
@@ -267,7 +270,7 @@ ErrRtn:
         Select Case colNo
             Case 1
                 Select Case e.KeyChar
-                    Case Chr(&H8), "0"c To "9"c, "`"c To "i"c
+                    Case Chr(&H8), "0"c To "9"c
                         ''BackSpace・数字キーならOK
                     Case Else
                         ''それ以外は入力不可
