@@ -7,6 +7,7 @@ Friend Class f_SetJisha
     Inherits System.Windows.Forms.Form
     Dim ObjIntMinWidth As Integer
     Dim ObjIntMinHeight As Integer
+    Dim ObjBlnLoadFailed As Boolean
 
     Private Sub CmdExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdExit.Click
         '□機能：自社情報設定フォームをクローズする
@@ -217,9 +218,18 @@ Friend Class f_SetJisha
         ToolTip1.SetToolTip(Me.txtUserNmTopInfo, "※文字制限はありませんが、実際に印刷して出力の可否を確認して下さい。")
         Exit Sub
 
-' If the file cannot be opened or read, loading stops silently with whatever was filled so far.
+' If the file cannot be opened or read, loading stops with whatever was filled so far. When the
+' file exists, the error is shown and the fields are not written back on close.
 ' The focus call and the tooltip below are then skipped.
 LoadError:
+        If System.IO.File.Exists(PubStrCurrentPath & "CarPrn06.dat") Then
+            ObjBlnLoadFailed = True
+            Call S_MsgBox("設定値の読み込みに失敗しました。" & vbCrLf & _
+                   ErrorToString(Err.Number) & vbCrLf & _
+                   Err.Number, _
+                   "S", _
+                   1)
+        End If
         On Error Resume Next
         FileClose(1)
         Exit Sub
@@ -228,6 +238,11 @@ LoadError:
 
     Private Sub SetJisha_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo SetError
+
+        If ObjBlnLoadFailed Then
+            Me.Dispose()
+            Exit Sub
+        End If
 
         FileOpen(1, PubStrCurrentPath & "CarPrn06.dat", OpenMode.Output)
 
