@@ -296,6 +296,8 @@ WRITE_FILEC_ERR:
 
         ' Every column is a text box column, so the editing control always has this type.
         TextEditCtrl = CType(e.Control, DataGridViewTextBoxEditingControl)
+        colNo = DataGridViewEx1.CurrentCell.ColumnIndex
+        RemoveHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
         AddHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
 
     End Sub
@@ -306,8 +308,7 @@ WRITE_FILEC_ERR:
             Case ObjDataGridViewEx1.NUM_SORT
                 Select Case e.KeyChar
                     Case vbBack, _
-                    "0"c To "9"c, _
-                    "`"c To "i"c
+                    "0"c To "9"c
                     Case Else
                         e.Handled = True
                 End Select
