@@ -256,10 +256,6 @@ Public Class f_SetNiniShrui
                         GoTo Key_OK
                     Case "0"c To "9"c                       '文字「0」～「9」の場合
                         GoTo Key_OK
-                    ' This range covers the characters whose codes equal Keys.NumPad0 to
-                    ' Keys.NumPad9.
-                    Case "`"c To "i"c                       '文字「0」(テンキー0)～「9」(テンキー9)の場合
-                        GoTo Key_OK
                     Case Else
                         '入力を許さない場合
                         e.Handled = True
@@ -557,6 +553,8 @@ LabelReadError1:                                                            '読
         ' The active control is kept so focus can return to it after the grid takes focus to
         ' commit.
         grdObj = Me.ActiveControl
+
+        If InObjName.CurrentCell Is Nothing Then Exit Sub
 
         Int_IdxRow = InObjName.CurrentCell.RowIndex
         Int_IdxCol = InObjName.CurrentCell.ColumnIndex
