@@ -284,6 +284,7 @@ L_Write1:
 
 
     Private Sub DataGridViewEx1_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewEx1.CellEnter
+        colNo = e.ColumnIndex
         Select Case e.ColumnIndex
             Case ObjDataGridViewEx1.TXT_RIKUUN
                 ' Japanese input is turned on only for the name column and turned off for the
@@ -309,8 +310,6 @@ L_Write1:
                     Case ChrW(Keys.Back) '←Back Space Key
                         'Do Nothing
                     Case "0" To "9"
-                        'Do Nothing
-                    Case ChrW(Keys.NumPad0) To ChrW(Keys.NumPad9)
                         'Do Nothing
                     Case Else
                         e.Handled = True
@@ -492,7 +491,7 @@ L_Read1:
             .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight '右寄せ
             .Name = "TextColumn2"                               'カラム名
             .Width = 65                                         'カラム幅
-            .MaxInputLength = ObjCnMaxLength + 5                '入力可能文字数は９文字
+            .MaxInputLength = ObjCnMaxLength + 1                '入力可能文字数は５文字
         End With
 
 
