@@ -640,8 +640,8 @@ Friend Class f_SetShokeihi
 		End If
 		
 		
-		' From here on, read errors no longer go to P_FormSet_Err. They are raised to the caller.
-		On Error GoTo 0
+		' From here on, read errors go to P_FormSet_Err.
+		On Error GoTo P_FormSet_Err
 		
 		
 		For ForIntCntControl = 0 To 1
