@@ -190,6 +190,7 @@ Public Class f_SetSobihin
     End Sub
     Private Sub DataGridView1_EditingControlShowing(sender As Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridViewEx1.EditingControlShowing
         TextEditCtrl = CType(e.Control, DataGridViewTextBoxEditingControl)
+        colNo = DataGridViewEx1.CurrentCell.ColumnIndex
         ' Removed again in CellEndEdit, so one handler is attached per edit.
         AddHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
     End Sub
@@ -200,9 +201,7 @@ Public Class f_SetSobihin
                     Select Case e.KeyChar
                         Case ChrW(Keys.Back)
                         Case "0"c To "9"c
-                        ' Backspace, digits and characters from "`" to "i" pass; every other key
-                        ' is swallowed.
-                        Case "`"c To "i"c
+                        ' Backspace and digits pass; every other key is swallowed.
                         Case Else
                             e.Handled = True
                     End Select
@@ -213,7 +212,6 @@ Public Class f_SetSobihin
                     Select Case e.KeyChar
                         Case ChrW(Keys.Back)
                         Case "0"c To "9"c
-                        Case "`"c To "i"c
                         Case Else
                             e.Handled = True
                     End Select
@@ -551,6 +549,11 @@ ERR_Exit:
         ' Turns off the add row, so it is neither formatted, sorted nor written.
         Me.DataGridViewEx1.AutoGenerateColumns = False
         Me.DataGridViewEx1.AllowUserToAddRows = False
+        If DataGridViewEx1.RowCount <= 0 Then
+            P_Update = True
+            Me.Dispose()
+            Exit Function
+        End If
 
         If IsNothing(DataGridViewEx1.CurrentCell) Then
             ' Gives a starting cell when none is current; RowCount > 0 was checked above.
