@@ -284,7 +284,9 @@ L6080:
     '備考：なし
     '-----------------------------------------
     Private Sub DataGridView1_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridViewEx1.EditingControlShowing
+        colNo = DataGridViewEx1.CurrentCell.ColumnIndex
         TextEditCtrl = e.Control
+        RemoveHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
         AddHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
     End Sub
 
@@ -294,7 +296,7 @@ L6080:
                 Select Case e.KeyChar
                     '空白部は入力可
                     Case System.Char.Parse(ControlChars.Back)
-                    Case "0"c To "9"c, "`"c To "i"c
+                    Case "0"c To "9"c
                         '数値は入力可
                     Case Else
                         e.Handled = True
