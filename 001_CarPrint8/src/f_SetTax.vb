@@ -45,6 +45,7 @@ Friend Class f_SetTax
 			' Cancelling the close keeps the dialog open with the entered values for correction.
 			If P_DataCheck() = False Then 
 				e.Cancel = True
+				ObjBlnUpdateMode = False
 				Exit Sub
 			End If
 		End If
