@@ -394,13 +394,7 @@ Public Class frmMain
                     ObjStrVerBuildNew(IntCnt) & _
                     ObjStrVerRevisionNew(IntCnt)) <> 0 Then
 
-                If (ObjStrVerMajorNew(IntCnt) & _
-                     ObjStrVerMinorNew(IntCnt) & _
-                     ObjStrVerBuildNew(IntCnt) & _
-                     ObjStrVerRevisionNew(IntCnt)) > (ObjStrVerMajor(IntCnt) & _
-                                                      ObjStrVerMinor(IntCnt) & _
-                                                      ObjStrVerBuild(IntCnt) & _
-                                                      ObjStrVerRevision(IntCnt)) Then
+                If P_IsNewerVer(IntCnt) Then
 
                     ObjBlnGoFile(IntCnt) = True
 
@@ -438,13 +432,7 @@ Public Class frmMain
                         ObjStrVerBuildNew(IntCnt) & _
                         ObjStrVerRevisionNew(IntCnt)) <> 0 Then
 
-                    If (ObjStrVerMajorNew(IntCnt) & _
-                         ObjStrVerMinorNew(IntCnt) & _
-                         ObjStrVerBuildNew(IntCnt) & _
-                         ObjStrVerRevisionNew(IntCnt)) > (ObjStrVerMajor(IntCnt) & _
-                                                          ObjStrVerMinor(IntCnt) & _
-                                                          ObjStrVerBuild(IntCnt) & _
-                                                          ObjStrVerRevision(IntCnt)) Then
+                    If P_IsNewerVer(IntCnt) Then
 
                         ObjBlnGoFile(IntCnt) = True
 
@@ -470,6 +458,27 @@ Public Class frmMain
         ' True is returned even when nothing is to be updated; the empty case is handled by the
         ' count check in Button2.
         P_CheckSelectedDir = True
+
+    End Function
+
+    ''' <summary>
+    ''' Compares the new and current versions of one file part by part as numbers.
+    ''' </summary>
+    Private Function P_IsNewerVer(ByVal IntCnt As Integer) As Boolean
+
+        Dim DblNew() As Double = {CDbl(ObjStrVerMajorNew(IntCnt)), CDbl(ObjStrVerMinorNew(IntCnt)), _
+                                  CDbl(ObjStrVerBuildNew(IntCnt)), CDbl(ObjStrVerRevisionNew(IntCnt))}
+        Dim DblNow() As Double = {CDbl(ObjStrVerMajor(IntCnt)), CDbl(ObjStrVerMinor(IntCnt)), _
+                                  CDbl(ObjStrVerBuild(IntCnt)), CDbl(ObjStrVerRevision(IntCnt))}
+        Dim i As Integer
+
+        For i = 0 To 3
+            If DblNew(i) <> DblNow(i) Then
+                Return DblNew(i) > DblNow(i)
+            End If
+        Next i
+
+        Return False
 
     End Function
 
