@@ -20,7 +20,7 @@ Partial Public Class f_SelJidoshaZei
     ''' <summary>
     ''' After Dispose this instance cannot be shown again, so callers need a new form each time.
     ''' </summary>
-    Private Sub f_SetRikuun_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub f_SelJidoshaZei_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         '処理終了
         Me.Dispose()
 
@@ -70,7 +70,7 @@ Partial Public Class f_SelJidoshaZei
     End Sub
 
 
-    Private Sub f_SetHensokuki_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub f_SelJidoshaZei_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         'キーが押された時の処理
         Dim rtn As String
         Dim ObjIntkeycode As Short
@@ -157,7 +157,7 @@ Partial Public Class f_SelJidoshaZei
     End Sub
 
 
-    Private Sub f_SetRikuun_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub f_SelJidoshaZei_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '初期処理
         KeyPreview = True
 

@@ -8,7 +8,7 @@ Partial Public Class f_SelJuryoZei
     ' *******************************
     '   終了処理
     ' *******************************
-    Private Sub f_SetRikuun_FormClosed(ByVal sender As Object, _
+    Private Sub f_SelJuryoZei_FormClosed(ByVal sender As Object, _
        ByVal e As System.Windows.Forms.FormClosedEventArgs) _
        Handles Me.FormClosed
 
@@ -36,7 +36,7 @@ Partial Public Class f_SelJuryoZei
     ' **********************************************
     '   キー処理
     ' **********************************************
-    Private Sub f_SetHensokuki_KeyDown(ByVal sender As Object, _
+    Private Sub f_SelJuryoZei_KeyDown(ByVal sender As Object, _
                ByVal e As System.Windows.Forms.KeyEventArgs) _
                Handles Me.KeyDown
 
@@ -125,7 +125,7 @@ Partial Public Class f_SelJuryoZei
     ' **********************************************
     '   フォームロード時処理
     ' **********************************************
-    Private Sub f_SetRikuun_Load(ByVal sender As Object, _
+    Private Sub f_SelJuryoZei_Load(ByVal sender As Object, _
                 ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.KeyPreview = True                        ' キーイベントをフォームで取得

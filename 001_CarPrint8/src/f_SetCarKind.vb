@@ -93,7 +93,7 @@ Public Class f_SetCarKind
     '/*                                                                      */
     '/* 改造        ：                                                        */
     '/************************************************************************/
-    Private Sub f_SetRikuun_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub f_SetCarKind_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
 
         ' Disposing the form once it is closed means this instance cannot be shown again.
         Me.Dispose()
@@ -165,7 +165,7 @@ Public Class f_SetCarKind
     '/* 備考        ：なし                                                   */
     '/* 改造        ：平成18年02月01日                                       */ 
     '/************************************************************************/
-    Private Sub f_SetHensokuki_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub f_SetCarKind_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
 
         Dim chk As Short
         Dim KeyCode As Short        '機能：キーコード Intager
@@ -259,7 +259,7 @@ Public Class f_SetCarKind
     '/*                                                                      */
     '/* 改造        ：                                                        */
     '/************************************************************************/
-    Private Sub f_SetRikuun_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub f_SetCarKind_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         If PubIntControl1 = 0 Then
             Me.Text = "車種 設定"

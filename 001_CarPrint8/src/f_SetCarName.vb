@@ -56,7 +56,7 @@ Public Class f_SetCarName
     ''' In edit mode this runs only after FormClosing has accepted P_DataCheck. It pads the sort
     ''' keys, sorts the rows and writes the file. Every path ends in Dispose.
     ''' </summary>
-    Private Sub f_SetRikuun_FormClosed(ByVal sender As Object,
+    Private Sub f_SetCarName_FormClosed(ByVal sender As Object,
                                        ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         Dim ObjStrData As String
@@ -218,7 +218,7 @@ ErrorHandler:
     End Sub
 
     ' PreviewingKey処理
-    Private Sub f_SetHensokuki_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub f_SetCarName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         '押されたキーの取得 
         Dim KeyCode As Short = e.KeyCode
         ' The modifier bits lie above the low 16 bits. Dividing gives Shift=1, Ctrl=2 and Alt=4,
@@ -297,7 +297,7 @@ ErrorHandler:
         Exit Sub
     End Sub
 
-    Private Sub f_SetRikuun_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub f_SetCarName_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         If MjVariable.PubIntControl1 = 0 Then
             Me.Text = "車名 設定"

@@ -28,7 +28,7 @@ Public Class f_SetHaikiryoUnit
     ''' Saving happens here, after FormClosing has already passed P_DataCheck. An empty grid returns
     ''' early and leaves the file untouched.
     ''' </summary>
-    Private Sub f_SetRikuun_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub f_SetHaikiryoUnit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error Resume Next
         If DataGridViewEx1.RowCount <= 0 Then
             Me.Dispose()
@@ -49,7 +49,7 @@ Public Class f_SetHaikiryoUnit
 
     End Sub
 
-    Private Sub f_SetHensokuki_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub f_SetHaikiryoUnit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim KeyCode As Short = e.KeyCode
         ' Modifier flags sit above bit 16 of KeyData, so 0 means no modifier. For example,
         ' Shift+F1 gives &H10000 \ &H10000 = 1. Control is tested separately first.
@@ -115,7 +115,7 @@ Public Class f_SetHaikiryoUnit
 
     End Sub
 
-    Private Sub f_SetRikuun_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub f_SetHaikiryoUnit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "排気量単位設定"
         Me.KeyPreview = True
 

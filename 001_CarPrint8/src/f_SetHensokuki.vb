@@ -26,7 +26,7 @@ Public Class f_SetHensokuki
 
 #Region "画面遷移"
     ''--画面遷移 2015/04/14
-    Private Sub f_SetRikuun_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub f_SetHensokuki_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ''---エラートラップ
         On Error Resume Next
 
@@ -204,7 +204,7 @@ ErrRtn:
 
 #Region "初期処理"
     ''-- 初期処理 2015/04/14
-    Private Sub f_SetRikuun_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub f_SetHensokuki_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ''--ウィンドウタイトルの設定
         Me.Text = "変速器設定"
 

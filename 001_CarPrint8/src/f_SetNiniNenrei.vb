@@ -35,7 +35,7 @@ Public Class f_SetNiniNenrei
     '引　数：sender - 発生source
     '　　　：e - イベント引数
     '********************************************************************************
-    Private Sub f_SetRikuun_FormClosed(ByVal sender As Object, _
+    Private Sub f_SetNiniNenrei_FormClosed(ByVal sender As Object, _
     ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ' Errors in the focus and sort steps are ignored so that closing always reaches the file
@@ -157,7 +157,7 @@ WRITE_FILEC_ERR:
     '引　数：sender - 発生source
     '　　　：e - イベント引数
     '********************************************************************************
-    Private Sub f_SetHensokuki_KeyDown(ByVal sender As Object, _
+    Private Sub f_SetNiniNenrei_KeyDown(ByVal sender As Object, _
     ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         Dim intKey As Short
@@ -228,7 +228,7 @@ WRITE_FILEC_ERR:
     '引　数：sender - 発生source
     '　　　：e - イベント引数
     '********************************************************************************
-    Private Sub f_SetRikuun_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub f_SetNiniNenrei_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = "任意保険運転者限定種類設定"
         ' The form sees keys before the grid, so F12 works while a cell has focus.

@@ -21,7 +21,7 @@ Public Class f_SetNiniShrui
     '　　　：(INP)e          :
     '　戻値：なし
     '-------------------------------------------------------------------------------
-    Private Sub f_SetRikuun_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub f_SetNiniShrui_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' Any error during the reformat and sort steps is skipped so that closing still reaches
         ' the write.
         On Error Resume Next
@@ -147,7 +147,7 @@ Public Class f_SetNiniShrui
     '　引数：なし
     '　戻値：なし
     '-------------------------------------------------------------------------------
-    Private Sub f_SetHensokuki_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub f_SetNiniShrui_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         Dim aKey1 As Short                  '押されたキー
         Dim aKey2 As Short                  'Controlキー
@@ -184,7 +184,7 @@ Public Class f_SetNiniShrui
     '　　　：(INP)e          :
     '　戻値：なし
     '-------------------------------------------------------------------------------
-    Private Sub f_SetRikuun_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub f_SetNiniShrui_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         '------------------
         ' 初期設定
         '------------------

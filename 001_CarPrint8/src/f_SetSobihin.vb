@@ -23,12 +23,12 @@ Public Class f_SetSobihin
     Private ObjIntMinHeight As Integer
 
     ''' <summary>
-    ''' f_SetRikuun_FormClosed
+    ''' f_SetSobihin_FormClosed
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub f_SetRikuun_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub f_SetSobihin_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Select mode never saves; only edit mode writes the file back.
         If PubIntControl1 <> 0 Then
             Me.Dispose()
@@ -65,7 +65,7 @@ Public Class f_SetSobihin
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub f_SetHensokuki_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub f_SetSobihin_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim ShiftCtlKey As Short
         Dim InKey As Short = e.KeyCode
         ' Leaves only the modifier bits, so 0 means no Shift, Ctrl or Alt is held.
@@ -140,7 +140,7 @@ Public Class f_SetSobihin
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub f_SetRikuun_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub f_SetSobihin_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' PubIntControl1 = 0 is the two-column edit layout (name, sort); any other value adds a
         ' button column in front, which moves every other column one place right.
         If PubIntControl1 = 0 Then
