@@ -57,7 +57,7 @@ Partial Public Class f_SelJidoshaZei
     ''' CmbSelect index 0 selects the old table and any other index the new one, through
     ''' S_SetComboCarType and the car type handler.
     ''' </summary>
-    Private Sub CmbCarName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbSelect.SelectedIndexChanged
+    Private Sub CmbSelect_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbSelect.SelectedIndexChanged
         '”新規”から”新規”の選択は何もせずに復帰
         If ObjOldHeadCarName = "0" And CmbSelect.SelectedIndex = 0 Then Exit Sub
 

@@ -220,7 +220,7 @@ Partial Public Class f_SelJuryoZei
         On Error GoTo 0
     End Sub
 
-    Private Sub CmbCarName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbSelect.SelectedIndexChanged
+    Private Sub CmbSelect_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbSelect.SelectedIndexChanged
         ' Changing the scheme swaps the exemption list, which in turn refills the car-type list
         ' through its own event. The grid is then rebuilt for the new combination.
         Call S_SetComboPrivateGenmen()
