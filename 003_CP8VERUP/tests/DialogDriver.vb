@@ -16,6 +16,9 @@ Public Class DialogDriver
 
     Private WithEvents ObjTimer As New Timer With {.Interval = 50}
     Private ReadOnly ObjSteps As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    ' A click that comes before a message box is ready leaves it open, so a box is clicked on every
+    ' tick that finds it open but read once.
+    Private ReadOnly ObjRead As New HashSet(Of Form)
 
     Public Sub OnShown(Of T As Form)(ByVal InSteps As Action(Of T))
         OnShown(GetType(T), Sub(f) InSteps(DirectCast(f, T)))
@@ -33,7 +36,7 @@ Public Class DialogDriver
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If TypeOf f Is ComFrmMsgBox AndAlso f.Visible Then
                 Dim m = DirectCast(f, ComFrmMsgBox)
-                Messages.Add(m.TextBox1.Text)
+                If ObjRead.Add(m) Then Messages.Add(m.TextBox1.Text)
                 If m.Button2.Visible AndAlso m.Button2.Text = "OK" Then
                     m.Button2.PerformClick()
                 Else
