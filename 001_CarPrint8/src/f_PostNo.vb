@@ -43,40 +43,22 @@ Friend Class f_PostNo
     End Sub
 
     ''' <summary>
-    ''' Activated fires each time the form regains focus. Cases 1 and 2 are guarded by ObjErrMsgFlg
-    ''' so their message shows once.
+    ''' Activated fires each time the form regains focus. ObjErrMsgFlg makes the message of status 1
+    ''' or 2 show once.
     ''' </summary>
     Private Sub PostNo_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
         Select Case FlgStatus
             Case 0
                 'Do事項なし
 
-            Case 1
-                '郵便番号辞書ファイルが存在しない
+            Case 1, 2
+                '郵便番号辞書ファイルが存在しない、または該当の郵便番号がない
 
                 '2012/03/27 ADD START 住所の表示ができていない件対策品
                 If Not ObjErrMsgFlg Then
                     ObjErrMsgFlg = True
                     '2012/03/27 ADD END   住所の表示ができていない件対策品
 
-                    MidaVoMsgBox.S_MsgBox(strMsg, "I", 1)
-
-                    '閉じるボタンにフォーカスを設定
-                    CmdExit.Focus()
-
-                    '使用しない郵便番号リストを使用不可にする。
-                    List1.Enabled = False
-
-                End If
-
-            Case 2
-                '該当の郵便番号がない
-
-                If Not ObjErrMsgFlg Then
-                    ObjErrMsgFlg = True
-
-                    strMsg = "対象データは０件です。"
-                    ' strMsg is overwritten here, so case 1's text is gone once this has run.
                     MidaVoMsgBox.S_MsgBox(strMsg, "I", 1)
 
                     '閉じるボタンにフォーカスを設定
@@ -382,6 +364,7 @@ Friend Class f_PostNo
 
             ' No matching rows: status 2, and Activated reports zero results.
             If index = -1 Then
+                strMsg = "対象データは０件です。"
                 FlgStatus = 2
             End If
 
