@@ -41,22 +41,7 @@ Partial Friend Class fTradein
         '車種取得
         txtShidaroriCarShashu.Text = PubStr下取車種(1)
         '元号(和暦)データ(年式見出)取得
-        If IsNumeric(Trim(PubStr下取車年式元号(1) & Microsoft.VisualBasic.Space(1))) Then
-            ' A numeric era code is used directly as the combo index, so it must lie within the
-            ' combo's item range.
-            CmbShitadoriCarGengo.SelectedIndex = Fix(Trim(PubStr下取車年式元号(1) & Microsoft.VisualBasic.Space(1)))
-        Else
-            ' Under Option Compare Text these cases also match lowercase "s" and "h". Any other
-            ' non-numeric code selects index 0.
-            Select Case PubStr下取車年式元号(1)
-                Case "S"
-                    CmbShitadoriCarGengo.SelectedIndex = 1
-                Case "H"
-                    CmbShitadoriCarGengo.SelectedIndex = 2
-                Case Else                       'NOP 暫定修正
-                    CmbShitadoriCarGengo.SelectedIndex = 0
-            End Select
-        End If
+        CmbShitadoriCarGengo.SelectedIndex = P_GengoIndex(PubStr下取車年式元号(1))
         'PG修正*****************
         '年式取得
         txtShitadoriCarNenshiki.Text = PubStr下取車年式(1)
@@ -233,18 +218,23 @@ ERROR_TERMINATE:
         End If
     End Function
     ''' <summary>
-    ''' Returns the era combo index that P_FormSet selects for a stored era code.
+    ''' Returns the era combo index for a stored era code, for P_FormSet to select and for
+    ''' P_CheckChenge to compare.
     ''' </summary>
     Private Function P_GengoIndex(ByVal strGengo As String) As Integer
         If IsNumeric(Trim(strGengo & Microsoft.VisualBasic.Space(1))) Then
+            ' A numeric era code is used directly as the combo index, so it must lie within the
+            ' combo's item range.
             P_GengoIndex = CInt(Fix(Trim(strGengo & Microsoft.VisualBasic.Space(1))))
         Else
+            ' Under Option Compare Text these cases also match lowercase "s" and "h". Any other
+            ' non-numeric code selects index 0.
             Select Case strGengo
                 Case "S"
                     P_GengoIndex = 1
                 Case "H"
                     P_GengoIndex = 2
-                Case Else
+                Case Else                       'NOP 暫定修正
                     P_GengoIndex = 0
             End Select
         End If
