@@ -466,19 +466,10 @@ Public Class frmMain
     ''' </summary>
     Private Function P_IsNewerVer(ByVal IntCnt As Integer) As Boolean
 
-        Dim DblNew() As Double = {CDbl(ObjStrVerMajorNew(IntCnt)), CDbl(ObjStrVerMinorNew(IntCnt)), _
-                                  CDbl(ObjStrVerBuildNew(IntCnt)), CDbl(ObjStrVerRevisionNew(IntCnt))}
-        Dim DblNow() As Double = {CDbl(ObjStrVerMajor(IntCnt)), CDbl(ObjStrVerMinor(IntCnt)), _
-                                  CDbl(ObjStrVerBuild(IntCnt)), CDbl(ObjStrVerRevision(IntCnt))}
-        Dim i As Integer
-
-        For i = 0 To 3
-            If DblNew(i) <> DblNow(i) Then
-                Return DblNew(i) > DblNow(i)
-            End If
-        Next i
-
-        Return False
+        Return New Version(CInt(ObjStrVerMajorNew(IntCnt)), CInt(ObjStrVerMinorNew(IntCnt)), _
+                           CInt(ObjStrVerBuildNew(IntCnt)), CInt(ObjStrVerRevisionNew(IntCnt))) > _
+               New Version(CInt(ObjStrVerMajor(IntCnt)), CInt(ObjStrVerMinor(IntCnt)), _
+                           CInt(ObjStrVerBuild(IntCnt)), CInt(ObjStrVerRevision(IntCnt)))
 
     End Function
 
