@@ -707,11 +707,7 @@ Partial Public Class f_SelJidoshaZei
         'Worksheet移動（選択時は前の車種から読込先にデータ退避）
         Call S_GridMoveCurrentCell(Me.DataGridViewEx1)
         If ObjBlnNowViewNew = True Then
-            If ObjBlnNowViewNew = True Then
-                Call S_SetRowsToRecords(ObjStrNewJidoshaZeiWork)
-            Else
-                Call S_SetRowsToRecords(ObjStrOldJidoshaZeiWork)
-            End If
+            Call S_SetRowsToRecords(ObjStrNewJidoshaZeiWork)
         End If
 
 
